@@ -1,0 +1,68 @@
+Imports System.Collections.Generic
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the main window as the program does and answers its dialogs as a person would.
+''' </summary>
+Module TestSupport
+
+    ''' <summary>A new main window (the program's default instance), shown.</summary>
+    Function OpenMainForm() As Melledex.FormMain
+        Melledex.My.MyProject.Forms.FormMain = Nothing
+        Melledex.My.MyProject.Forms.FormODF = Nothing
+        Dim form As Melledex.FormMain = Melledex.My.MyProject.Forms.FormMain
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    ''' <summary>A control of the main window by its name, wherever it sits.</summary>
+    Function Find(Of T As Control)(ByVal form As Form, ByVal name As String) As T
+        Return CType(form.Controls.Find(name, True)(0), T)
+    End Function
+
+    ''' <summary>
+    ''' Runs action, answering each dialog it opens with the next answer: a path is typed into a
+    ''' file dialog's "File name:" box before Open / Save is clicked; a message box is closed with
+    ''' its first button. Returns the texts of the message boxes.
+    ''' </summary>
+    Function Answering(ByVal action As Action, ByVal ParamArray answers() As String) As List(Of String)
+        Dim pending As New Queue(Of String)(answers)
+        Dim messages As New List(Of String)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                For Each dialog As Form In Application.OpenForms
+                    If dialog.GetType.Name = "MessageBoxForm" Then
+                        messages.Add(CStr(dialog.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)))
+                        FirstButton(dialog, Nothing).PerformClick()
+                        Exit For
+                    ElseIf dialog.GetType.Name = "DialogForm" Then
+                        Dim boxes = AllControls(dialog).OfType(Of ComboBox).Where(Function(c) c.GetType Is GetType(ComboBox)).ToList
+                        boxes(1).Text = pending.Dequeue
+                        FirstButton(dialog, {"Open", "Save", "OK"}).PerformClick()
+                        Exit For
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Return messages
+    End Function
+
+    Private Function FirstButton(ByVal dialog As Form, ByVal texts() As String) As Button
+        Return AllControls(dialog).OfType(Of Button).First(Function(b) texts Is Nothing OrElse texts.Contains(b.Text.Replace("&", "")))
+    End Function
+
+    Private Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+End Module
