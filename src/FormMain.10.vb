@@ -8,7 +8,7 @@ Partial Public Class FormMain
     ''' repaint. The slots are fixed: 0 pedal, 1 great, 2 swell, 3 positive, 4 choir. manual must
     ''' therefore hold at least indexes 0 to 4.
     ''' </summary>
-    Private Sub PanelConsole_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub PanelConsole_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PanelConsole.Paint
 
         ' {1250} PIPE ORGAN CONSOLE MANUALS AND PEDAL DEFINITION
 
@@ -39,7 +39,7 @@ Partial Public Class FormMain
     ''' and CB90 reads index 89. The second dimension of stopRank must reach at least 89 for
     ''' whichever manual is active, or painting raises an index error.
     ''' </summary>
-    Private Sub PanelRank_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub PanelRank_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PanelRank.Paint
 
         ' {1280} TINT REGISTER CHECK BOXES IN ACTIVE COLOR, ACCORDING TO THE LOADED RANK
 
@@ -692,7 +692,7 @@ Partial Public Class FormMain
     ''' on every repaint. activeManual indexes manual and stopRank. activeRank indexes Rank and the
     ''' second dimension of stopRank.
     ''' </summary>
-    Private Sub PanelSamples_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub PanelSamples_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PanelSamples.Paint
 
         ' {1300} READ AND SHOW RANK PARAMETERS
 

@@ -4,7 +4,7 @@ Partial Public Class FormMain
 
     '---Stops Parameters Panel
     '--------------------------
-    Private Sub PanelParamStop_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub PanelParamStop_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PanelParamStop.Paint
 
         ' The locals mirror activeManual and activeRank. Some lines use the fields directly, and
         ' both give the same slot.
@@ -87,7 +87,7 @@ Partial Public Class FormMain
                 RadioButtonTranspo3.Checked = True
             Case 700
                 RadioButtonTranspo5.Checked = True
-            Case 1100
+            Case 1000
                 RadioButtonTranspo7.Checked = True
             Case 1200
                 RadioButtonOctaveUp.Checked = True
@@ -116,7 +116,7 @@ Partial Public Class FormMain
 
     '---Coupleurs panel
     '------------------
-    Private Sub PanelCouplers_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub PanelCouplers_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PanelCouplers.Paint
 
         ' Chody
         CheckBoxCoupler22.Enabled = CheckBox_Add_Choir.Checked
@@ -137,7 +137,7 @@ Partial Public Class FormMain
 
     End Sub
 
-    Private Sub TextBoxPatternName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxPatternName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxPatternName.TextChanged
         ' Any edit is replaced by patternName, so the box always shows the loaded pattern.
         TextBoxPatternName.Text = patternName
     End Sub
@@ -156,7 +156,11 @@ Partial Public Class FormMain
     Private Sub StopsButtons_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cb02.MouseDown, cb03.MouseDown, cb04.MouseDown, cb05.MouseDown, cb06.MouseDown, _
         cb20.MouseDown, cb21.MouseDown, cb22.MouseDown, cb23.MouseDown, cb24.MouseDown, cb25.MouseDown, cb26.MouseDown, cb27.MouseDown, cb28.MouseDown, cb29.MouseDown, cb30.MouseDown, _
         cb31.MouseDown, cb32.MouseDown, cb33.MouseDown, cb34.MouseDown, cb35.MouseDown, cb36.MouseDown, cb37.MouseDown, cb38.MouseDown, cb39.MouseDown, cb40.MouseDown, _
-        cb41.MouseDown, cb42.MouseDown, cb43.MouseDown, cb44.MouseDown, cb45.MouseDown, cb46.MouseDown, cb47.MouseDown, cb48.MouseDown
+        cb41.MouseDown, cb42.MouseDown, cb43.MouseDown, cb44.MouseDown, cb45.MouseDown, cb46.MouseDown, cb47.MouseDown, cb48.MouseDown, _
+        cb01.MouseDown, cb07.MouseDown, cb08.MouseDown, cb09.MouseDown, cb10.MouseDown, cb11.MouseDown, cb12.MouseDown, cb13.MouseDown, cb14.MouseDown, cb15.MouseDown, cb16.MouseDown, cb17.MouseDown, cb18.MouseDown, cb19.MouseDown, _
+        CB49.MouseDown, CB50.MouseDown, CB51.MouseDown, CB52.MouseDown, CB53.MouseDown, CB54.MouseDown, CB55.MouseDown, cb56.MouseDown, CB57.MouseDown, CB58.MouseDown, CB59.MouseDown, CB60.MouseDown, CB61.MouseDown, CB62.MouseDown, _
+        CB63.MouseDown, CB64.MouseDown, CB65.MouseDown, CB66.MouseDown, CB67.MouseDown, CB68.MouseDown, CB69.MouseDown, CB70.MouseDown, CB71.MouseDown, CB72.MouseDown, CB73.MouseDown, CB74.MouseDown, CB75.MouseDown, CB76.MouseDown, _
+        CB77.MouseDown, CB78.MouseDown, CB79.MouseDown, CB80.MouseDown, CB81.MouseDown, CB82.MouseDown, CB83.MouseDown, CB84.MouseDown, CB85.MouseDown, CB86.MouseDown, CB87.MouseDown, CB88.MouseDown, CB89.MouseDown, CB90.MouseDown
 
 
         ' The rank index comes from the last two characters of the button name, minus one: cb23
@@ -224,7 +228,11 @@ Partial Public Class FormMain
     Private Sub StopButtons_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cb02.MouseUp, cb03.MouseUp, cb04.MouseUp, cb05.MouseUp, cb06.MouseUp, _
         cb20.MouseUp, cb21.MouseUp, cb22.MouseUp, cb23.MouseUp, cb24.MouseUp, cb25.MouseUp, cb26.MouseUp, cb27.MouseUp, cb28.MouseUp, cb29.MouseUp, _
          cb30.MouseUp, cb31.MouseUp, cb32.MouseUp, cb33.MouseUp, cb34.MouseUp, cb35.MouseUp, cb36.MouseUp, cb37.MouseUp, cb38.MouseUp, cb39.MouseUp, _
-         cb40.MouseUp, cb41.MouseUp, cb42.MouseUp, cb43.MouseUp, cb44.MouseUp, cb45.MouseUp, cb46.MouseUp, cb47.MouseUp, cb48.MouseUp
+         cb40.MouseUp, cb41.MouseUp, cb42.MouseUp, cb43.MouseUp, cb44.MouseUp, cb45.MouseUp, cb46.MouseUp, cb47.MouseUp, cb48.MouseUp, _
+        cb01.MouseUp, cb07.MouseUp, cb08.MouseUp, cb09.MouseUp, cb10.MouseUp, cb11.MouseUp, cb12.MouseUp, cb13.MouseUp, cb14.MouseUp, cb15.MouseUp, cb16.MouseUp, cb17.MouseUp, cb18.MouseUp, cb19.MouseUp, _
+        CB49.MouseUp, CB50.MouseUp, CB51.MouseUp, CB52.MouseUp, CB53.MouseUp, CB54.MouseUp, CB55.MouseUp, cb56.MouseUp, CB57.MouseUp, CB58.MouseUp, CB59.MouseUp, CB60.MouseUp, CB61.MouseUp, CB62.MouseUp, _
+        CB63.MouseUp, CB64.MouseUp, CB65.MouseUp, CB66.MouseUp, CB67.MouseUp, CB68.MouseUp, CB69.MouseUp, CB70.MouseUp, CB71.MouseUp, CB72.MouseUp, CB73.MouseUp, CB74.MouseUp, CB75.MouseUp, CB76.MouseUp, _
+        CB77.MouseUp, CB78.MouseUp, CB79.MouseUp, CB80.MouseUp, CB81.MouseUp, CB82.MouseUp, CB83.MouseUp, CB84.MouseUp, CB85.MouseUp, CB86.MouseUp, CB87.MouseUp, CB88.MouseUp, CB89.MouseUp, CB90.MouseUp
 
         If soundOn Then
             My.Computer.Audio.Stop()
@@ -232,7 +240,7 @@ Partial Public Class FormMain
 
     End Sub
 
-    Private Sub TrackBarTremulantDepth_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrackBarTremulantDepth_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarTremulantDepth.Scroll
 
         LabelTremDepth.Text = "Trem. Depth " & TrackBarTremulantDepth.Value
         stopTremulantAmp(activeManual, activeRank) = TrackBarTremulantDepth.Value
@@ -335,7 +343,7 @@ Partial Public Class FormMain
 
     End Sub
 
-    Private Sub PictureBoxBkGrnd1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBoxBkGrnd1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxBkGrnd1.Click
 
         bkGroundStyle = 1
 
@@ -357,7 +365,7 @@ Partial Public Class FormMain
 
     End Sub
 
-    Private Sub PictureBoxBkGrnd2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBoxBkGrnd2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxBkGrnd2.Click
 
         bkGroundStyle = 2
 
@@ -377,7 +385,7 @@ Partial Public Class FormMain
 
     End Sub
 
-    Private Sub PictureBoxBkGrnd3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBoxBkGrnd3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxBkGrnd3.Click
 
         bkGroundStyle = 3
 
@@ -396,7 +404,7 @@ Partial Public Class FormMain
 
     End Sub
 
-    Private Sub PictureBoxBkGrnd4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBoxBkGrnd4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxBkGrnd4.Click
 
         bkGroundStyle = 4
 
@@ -416,7 +424,7 @@ Partial Public Class FormMain
 
     End Sub
 
-    Private Sub PictureBoxBkGrnd5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBoxBkGrnd5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxBkGrnd5.Click
 
         bkGroundStyle = 5
 
@@ -436,7 +444,7 @@ Partial Public Class FormMain
 
     End Sub
 
-    Private Sub PictureBoxBkGrnd6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBoxBkGrnd6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxBkGrnd6.Click
 
         bkGroundStyle = 6
 
@@ -463,7 +471,7 @@ Partial Public Class FormMain
     '---------------- FILE Menu -------------------
     '----------------------------------------------
 
-    Private Sub Open_Personal_Template(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Open_Personal_Template(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuOpenPersonalTemplate.Click
 
         Dim fileName As String
 
@@ -496,7 +504,7 @@ Partial Public Class FormMain
 
     End Sub
 
-    Private Sub Open_Default_Template(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Open_Default_Template(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuOpenDefaultTemplate.Click
 
         init_All_New()
 
@@ -507,7 +515,7 @@ Partial Public Class FormMain
 
     End Sub
 
-    Private Sub OpenFenverexExtendedTemplate(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenFenverexExtendedTemplate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuOpenFenverexExtendedTemplate.Click
 
         init_All_New()
 
@@ -518,7 +526,7 @@ Partial Public Class FormMain
         open_a_pattern(patternName)
 
     End Sub
-    Private Sub Menu_OpenStAnneMoseleyTemplate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Menu_OpenStAnneMoseleyTemplate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuOpenStAnneMoseleyTemplate.Click
         init_All_New()
 
         iniFile = Application.StartupPath & "\pat files\STE-ANNE.pat"
@@ -528,7 +536,7 @@ Partial Public Class FormMain
         open_a_pattern(patternName)
     End Sub
 
-    Private Sub Menu_Reset_All(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Menu_Reset_All(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuResetAll.Click
         init_All_New()
         init_remaining()
 
@@ -536,7 +544,7 @@ Partial Public Class FormMain
     ''' <summary>
     ''' End stops the process at once, so no FormClosing handlers run.
     ''' </summary>
-    Private Sub Quit(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Quit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuQuit.Click
         End
     End Sub
 

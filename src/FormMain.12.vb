@@ -8,7 +8,7 @@ Partial Public Class FormMain
     ''' Each help handler shows French text when French is True and English otherwise. The 0&amp;
     ''' style gives a message box with an OK button only.
     ''' </summary>
-    Private Sub help_EnclosedManuals(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub help_EnclosedManuals(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuEnclosedManuals.Click
         Dim message As Object
         If French = True Then
             message = "Vous pouvez enfermer dans une boîte d'expression, tout un clavier ou seulement quelques jeux."
@@ -31,7 +31,7 @@ Partial Public Class FormMain
 #End Region
 
 #Region "TREBLE AND BASS PITCH"
-    Private Sub help_TrebleAndBassPitch(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub help_TrebleAndBassPitch(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrebleAndBassPitchToolStripMenuItem.Click
         Dim message As Object
         If French = True Then
             message = "Le Pitch (hauteur du son) est determiné dans le fichier pattern qui décrit chaque jeu d'un sample-set," + _
@@ -62,7 +62,7 @@ Partial Public Class FormMain
 #End Region
 
 #Region "PIPES LAYOUT"
-    Private Sub help_PipesLayout(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub help_PipesLayout(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuPipesLayout.Click
         Dim message As Object
         If French = True Then
             message = "Case 1 : Division selon Ut,Ut# ,Ut à gauche, basses aux extrémités"
@@ -86,7 +86,7 @@ Partial Public Class FormMain
 #End Region
 
 #Region "Select Stop"
-    Private Sub help_SelectUnselectAStop(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub help_SelectUnselectAStop(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSelectUnselectAStop.Click
         Dim madString As String
         If French = True Then
             madString = ""
@@ -103,7 +103,7 @@ Partial Public Class FormMain
 #End Region
 
 #Region "MIXING STOPS FROM DIFFERENT SAMPLE-SET"
-    Private Sub help_MixingStopsFromDifferentSamplesets_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub help_MixingStopsFromDifferentSamplesets_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuMixingStopsFromDifferentSamplesets.Click
         Dim madString As String
         If French = True Then
             madString = ""
@@ -132,7 +132,7 @@ Partial Public Class FormMain
 #End Region
 
 #Region "SHORT,MEDIUM, NORMAL RELEASE"
-    Private Sub help_ShortMediumNormalRelease(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub help_ShortMediumNormalRelease(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuShortMediumNormalRelease.Click
         Dim madString As String
         If French = True Then
             madString = ""
@@ -160,7 +160,7 @@ Partial Public Class FormMain
 #End Region
 
 #Region "NOISES"
-    Private Sub help_Noises(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub help_Noises(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuNoises.Click
         Dim madString As String
         If French = True Then
             madString = ""
@@ -179,7 +179,7 @@ Partial Public Class FormMain
 #End Region
 
 #Region "TREMULANTS"
-    Private Sub help_Tremulants(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub help_Tremulants(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuTremulants.Click
         Dim madString As String
         If French = True Then
             madString = ""
@@ -202,7 +202,7 @@ Partial Public Class FormMain
     ''' On leaving, a medium duration outside 1 to 1999 is cleared. Clearing the text raises
     ''' TextChanged with 0, which stores nothing, so the rank keeps its last accepted value.
     ''' </summary>
-    Private Sub TextBoxMediumDuration_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxMediumDuration_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxMediumDuration.Leave
         Dim duration As Integer
         If TextBoxMediumDuration.Text <> "" Then
             ' Val reads only the leading number, and CInt rounds. For example, "150ms" gives 150,
@@ -218,7 +218,7 @@ Partial Public Class FormMain
     ''' This runs on every keystroke, so partial entries are stored as they are typed. Typing "1500"
     ''' stores 1, 15, 150 and then 1500 in turn.
     ''' </summary>
-    Private Sub TextBoxMediumDuration_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxMediumDuration_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxMediumDuration.TextChanged
         Dim duration As Integer = CInt(Val(TextBoxMediumDuration.Text))
         ' Only 1 to 1999 reaches the rank, the same range the Leave handler enforces. Values of 0,
         ' below 0, or 2000 and up leave the stored duration unchanged.
@@ -231,7 +231,7 @@ Partial Public Class FormMain
     ''' This applies the same 1 to 1999 rule as the medium duration. Here it only clears the text
     ''' box and writes nothing to the rank.
     ''' </summary>
-    Private Sub TextBoxShortDuration_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxShortDuration_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxShortDuration.Leave
         Dim duration As Integer
         If TextBoxShortDuration.Text <> "" Then
             duration = CInt(Val(TextBoxShortDuration.Text))
@@ -241,7 +241,7 @@ Partial Public Class FormMain
         End If
     End Sub
 
-    Private Sub TextBoxShortDuration_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxShortDuration_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxShortDuration.TextChanged
 
     End Sub
 
@@ -250,29 +250,29 @@ Partial Public Class FormMain
     ''' form reads or checks the flags.
     ''' </summary>
     Private Sub CheckBoxEnclosurePage_CheckedChanged(ByVal sender As System.Object, _
-                                                     ByVal e As System.EventArgs)
+                                                     ByVal e As System.EventArgs) Handles CheckBoxEnclosurePage.CheckedChanged
         allowEnclosurePage = CheckBoxEnclosurePage.Checked
     End Sub
 
     Private Sub CheckBoxWindPage_CheckedChanged(ByVal sender As System.Object, _
-                                                ByVal e As System.EventArgs)
+                                                ByVal e As System.EventArgs) Handles CheckBoxWindPage.CheckedChanged
         allowWindPage = CheckBoxWindPage.Checked
     End Sub
 
     Private Sub CheckBoxKeyboardPage_CheckedChanged(ByVal sender As System.Object, _
-                                                    ByVal e As System.EventArgs)
+                                                    ByVal e As System.EventArgs) Handles CheckBoxKeyboardPage.CheckedChanged
         allowKeyboardPage = CheckBoxKeyboardPage.Checked
     End Sub
 
     Private Sub CheckBoxControlPage_CheckedChanged(ByVal sender As System.Object, _
-                                                   ByVal e As System.EventArgs)
+                                                   ByVal e As System.EventArgs) Handles CheckBoxControlPage.CheckedChanged
         allowControlPage = CheckBoxControlPage.Checked
     End Sub
     ''' <summary>
     ''' Scroll fires only when the user moves the slider. Code that sets TrackBarGrid.Value must
     ''' also set Grid and LabelGrid itself.
     ''' </summary>
-    Private Sub TrackBarGrid_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrackBarGrid_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarGrid.Scroll
         Dim mygrid As Short
 
         ' The slider value is narrowed to Short, and the label shows the square grid. For example,
@@ -286,13 +286,13 @@ Partial Public Class FormMain
     ''' CheckedChanged also fires on the button being unchecked. The Checked test makes only the
     ''' newly selected button write its style.
     ''' </summary>
-    Private Sub RadioButtonButtonID24_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButtonButtonID24_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonGenButtonID24.CheckedChanged
         If RadioButtonGenButtonID24.Checked = True Then
             console.generalStyle = 24
         End If
     End Sub
 
-    Private Sub RadioButtontoePISTON_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButtontoePISTON_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonGenToePISTON.CheckedChanged
         If RadioButtonGenToePISTON.Checked = True Then
             console.generalStyle = 6
         End If
@@ -302,30 +302,30 @@ Partial Public Class FormMain
     ''' CheckedChanged handler. If the button is already checked, no event fires and the style is
     ''' left as it is.
     ''' </summary>
-    Private Sub PictureToePiston_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureToePiston_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxToePiston.Click
         RadioButtonGenToePISTON.Checked = True
     End Sub
 
 
-    Private Sub PictureBoxButtonRound_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBoxButtonRound_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxRound.Click
         RadioButtonGenButtonID24.Checked = True
     End Sub
 
-    Private Sub PictureBoxDivRect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBoxDivRect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxDivRect.Click
         RadioButtonDivRect.Checked = True
     End Sub
 
-    Private Sub PictureBoxDivRoundID28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBoxDivRoundID28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxDivRound.Click
         RadioButtonDivRoundID28.Checked = True
     End Sub
 
-    Private Sub RadioButtonDivRect_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButtonDivRect_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonDivRect.CheckedChanged
         If RadioButtonDivRect.Checked = True Then
             divisionalStyle = 1
         End If
     End Sub
 
-    Private Sub RadioButtonDivRound_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButtonDivRound_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonDivRoundID28.CheckedChanged
         If RadioButtonDivRoundID28.Checked = True Then
             divisionalStyle = 28
         End If
@@ -336,7 +336,7 @@ Partial Public Class FormMain
     ''' Every keystroke writes the X position, with no range check. Empty or non-numeric text stores
     ''' 0.
     ''' </summary>
-    Private Sub TextBoxGenX_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxGenX_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxGenX.TextChanged
         console.generalsPosX = CInt(Val(TextBoxGenX.Text))
     End Sub
 
@@ -344,7 +344,7 @@ Partial Public Class FormMain
     ''' On leaving, a Y above screenH - 40 is clamped to that value. For example, with screenH 1080,
     ''' entering 1100 becomes 1040.
     ''' </summary>
-    Private Sub TextBoxGenY_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxGenY_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxGenY.Leave
         If (Val(TextBoxGenY.Text) > screenH - 40) Then
             ' The position is written here directly because rewriting the text raises TextChanged
             ' with exactly screenH - 40. That handler accepts only values below the limit, so it
@@ -358,7 +358,7 @@ Partial Public Class FormMain
     ''' Only values below screenH - 40 are stored while typing. A higher value keeps the previous
     ''' position until Leave clamps it.
     ''' </summary>
-    Private Sub TextBoxGenY_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxGenY_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxGenY.TextChanged
         If (Val(TextBoxGenY.Text) < screenH - 40) Then
             console.generalsPosY = CInt(Val(TextBoxGenY.Text))
         End If
@@ -370,15 +370,15 @@ Partial Public Class FormMain
     ''' The label style comes straight from the picture click. No radio button holds or shows the
     ''' choice.
     ''' </summary>
-    Private Sub PictureBoxLabel01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBoxLabel01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxLabel01.Click
         labelstyle = 39
     End Sub
 
-    Private Sub PictureBoxLabel03_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBoxLabel03_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxLabel03.Click
         labelstyle = 41
     End Sub
 
-    Private Sub PictureBoxLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBoxLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxLabel.Click
         labelstyle = 5
     End Sub
 
@@ -388,7 +388,7 @@ Partial Public Class FormMain
     ''' so each handler also runs when its button is unchecked, and the stored model is whichever
     ''' handler ran last.
     ''' </summary>
-    Private Sub RadioButtonTremFlute8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButtonTremFlute8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonTremFlute8.CheckedChanged
         stopRank(activeManual, activeRank).tremulantModel = 1
         ' The stop takes the tremulant ID of its manual, narrowed to Short. The label shows that
         ' ID.
@@ -396,30 +396,30 @@ Partial Public Class FormMain
         LabelTremulant.Text = manual(activeManual).tremID.ToString
     End Sub
 
-    Private Sub RadioButtonTremGambe8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButtonTremGambe8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonTremGambe8.CheckedChanged
         stopRank(activeManual, activeRank).tremulantModel = 2
         stopRank(activeManual, activeRank).tremulantID = CShort(manual(activeManual).tremID)
         LabelTremulant.Text = manual(activeManual).tremID.ToString
     End Sub
 
-    Private Sub RadioButtonTremTrumpet8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButtonTremTrumpet8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonTremTrumpet8.CheckedChanged
         stopRank(activeManual, activeRank).tremulantModel = 3
         stopRank(activeManual, activeRank).tremulantID = CShort(manual(activeManual).tremID)
         LabelTremulant.Text = manual(activeManual).tremID.ToString
     End Sub
 
-    Private Sub RadioButtonTremSalicet4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButtonTremSalicet4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonTremSalicet4.CheckedChanged
         stopRank(activeManual, activeRank).tremulantModel = 4
         stopRank(activeManual, activeRank).tremulantID = CShort(manual(activeManual).tremID)
         LabelTremulant.Text = manual(activeManual).tremID.ToString
     End Sub
-    Private Sub RadioButtonTremPiccolo2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButtonTremPiccolo2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonTremPiccolo2.CheckedChanged
         stopRank(activeManual, activeRank).tremulantModel = 5
         stopRank(activeManual, activeRank).tremulantID = CShort(manual(activeManual).tremID)
         LabelTremulant.Text = manual(activeManual).tremID.ToString
     End Sub
 
-    Private Sub RadioButtonNoTremulant_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButtonNoTremulant_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonNoTremulant.CheckedChanged
         stopRank(activeManual, activeRank).tremulantModel = 0
         stopRank(activeManual, activeRank).tremulantID = 0
         LabelTremulant.Text = ""
@@ -433,7 +433,7 @@ Partial Public Class FormMain
     ''' This menu item toggles its own Checked state. It then sets every rank of manual 2 to model 1
     ''' when checked, or 0 when unchecked, overwriting any model 2 to 5 chosen per stop.
     ''' </summary>
-    Private Sub AllSwellWithTremMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AllSwellWithTremMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AllSwellWithTremMenu.Click
         Dim r As Integer
         Dim associateTremulant As Integer
         AllSwellWithTremMenu.Checked = Not AllSwellWithTremMenu.Checked
@@ -453,7 +453,7 @@ Partial Public Class FormMain
     ''' <summary>
     ''' This does the same as the menu above, but on manual 3.
     ''' </summary>
-    Private Sub AllPositiveWithTremMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AllPositiveWithTremMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AllPositiveWithTremMenu.Click
         Dim r As Integer
         Dim associateTremulant As Integer
         AllPositiveWithTremMenu.Checked = Not AllPositiveWithTremMenu.Checked
@@ -474,12 +474,12 @@ Partial Public Class FormMain
     ''' These two pedal items always end in opposite states. A click on either one swaps both. For
     ''' example, if Ste-Anne is checked and Fenverex is not, clicking Ste-Anne leaves Fenverex checked.
     ''' </summary>
-    Private Sub SteAnnePedalMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SteAnnePedalMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SteAnnePedalMenuItem.Click
         SteAnnePedalMenuItem.Checked = Not SteAnnePedalMenuItem.Checked
         FenverexPedalMenuItem.Checked = Not SteAnnePedalMenuItem.Checked
     End Sub
 
-    Private Sub FenverexPedalMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FenverexPedalMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FenverexPedalMenuItem.Click
         FenverexPedalMenuItem.Checked = Not FenverexPedalMenuItem.Checked
         SteAnnePedalMenuItem.Checked = Not FenverexPedalMenuItem.Checked
 
@@ -487,15 +487,15 @@ Partial Public Class FormMain
     ''' <summary>
     ''' Each noise item toggles on its own. Here the choice lives only in the item's Checked state.
     ''' </summary>
-    Private Sub MenuBlowerSteAnne_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuBlowerSteAnne_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuBlowerSteAnne.Click
         MenuBlowerSteAnne.Checked = Not MenuBlowerSteAnne.Checked
     End Sub
 
-    Private Sub MenuStopActionSteAnne_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuStopActionSteAnne_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuStopActionSteAnne.Click
         MenuStopActionSteAnne.Checked = Not MenuStopActionSteAnne.Checked
     End Sub
 
-    Private Sub MenuKeyActionSteAnne_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuKeyActionSteAnne_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuKeyActionSteAnne.Click
         MenuKeyActionSteAnne.Checked = Not MenuKeyActionSteAnne.Checked
     End Sub
 #End Region

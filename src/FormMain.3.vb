@@ -5,7 +5,7 @@ Imports System.Security.AccessControl
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub CREATE_ODF_(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CREATE_ODF_(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_create_ODF.Click
 
         Dim StopID As Integer
         Dim r

@@ -287,7 +287,7 @@ Partial Public Class FormMain
 
 #End Region
 
-    Private Sub Button_Save_ODF_Click(sender As Object, e As EventArgs)
+    Private Sub Button_Save_ODF_Click(sender As Object, e As EventArgs) Handles Button_Save_ODF.Click
         Save_the_ODF()
     End Sub
 End Class

@@ -112,7 +112,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub RadioButtonGreat_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub RadioButtonGreat_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButtonGreat.CheckedChanged
 
         If RadioButtonGreat.Checked Then
 
@@ -129,7 +129,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub RadioButtonswell_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub RadioButtonswell_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButtonswell.CheckedChanged
         If RadioButtonSwell.Checked Then
             activeManual = 2
         End If
@@ -139,7 +139,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub RadioButtonpositive_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub RadioButtonpositive_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButtonpositive.CheckedChanged
         If RadioButtonPositive.Checked Then
 
             activeManual = 3
@@ -150,7 +150,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub RadioButtonChoir_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub RadioButtonChoir_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButtonChoir.CheckedChanged
         If RadioButtonChoir.Checked Then
 
             activeManual = 4
@@ -161,7 +161,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub RadioButtonPedal_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub RadioButtonPedal_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButtonPedal.CheckedChanged
         If RadioButtonPedal.Checked Then
 
             activeManual = 0
@@ -171,7 +171,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub CheckBox_Add_Swell_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub CheckBox_Add_Swell_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CheckBox_Add_Swell.CheckedChanged
 
         If CheckBox_Add_Swell.Checked Then
             manual(2).is_Actived = True
@@ -221,7 +221,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub CheckBox_Add_Positive_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub CheckBox_Add_Positive_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CheckBox_Add_Positive.CheckedChanged
         If CheckBox_Add_Positive.Checked Then
             manual(3).is_Actived = True
             CheckBox_Add_Positive.BackColor = Color.DarkBlue
@@ -260,7 +260,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub CheckBox_Add_Choir_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub CheckBox_Add_Choir_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CheckBox_Add_Choir.CheckedChanged
         If CheckBox_Add_Choir.Checked Then
             manual(4).is_Actived = True
             CheckBox_Add_Choir.BackColor = Color.DarkMagenta
@@ -291,7 +291,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub CheckBox_Add_Great_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub CheckBox_Add_Great_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CheckBox_Add_Great.CheckedChanged
         manual(1).is_Actived = CheckBox_Add_Great.Checked
 
 
@@ -324,7 +324,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub CheckBox_Add_Pedal_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub CheckBox_Add_Pedal_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CheckBox_Add_Pedal.CheckedChanged
         manual(0).is_Actived = CheckBox_Add_Pedal.Checked
 
 
@@ -356,7 +356,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub TrackBarVolume36_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub TrackBarVolume36_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TrackBarVolume36.Scroll
 
         Labelvolume36.Text = "Bass Level " + CStr(TrackBarVolume36.Value)
         ' Slider values go to the rank of whichever manual is currently selected, so the manual
@@ -366,7 +366,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub TrackBarVolume96_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub TrackBarVolume96_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TrackBarVolume96.Scroll
 
         LabelVolume96.Text = "Treeble " + CStr(TrackBarVolume96.Value)
         stopRank(activeManual, activeRank).volume96 = TrackBarVolume96.Value
@@ -374,7 +374,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub TrackBarReverb_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub TrackBarReverb_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TrackBarReverb.Scroll
 
         LabelReverb.Text = CStr(TrackBarReverb.Value) + " (ms)"
         stopRank(activeManual, activeRank).reverbTail = TrackBarReverb.Value
@@ -382,7 +382,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub TextBoxPitch36_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub TextBoxPitch36_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TextBoxPitch36.TextChanged
 
         ' Writing Text raises TextChanged again, and that nested call stores the clamped value.
         ' The stored pitch stays within -9000..9000. Val reads leading digits only, so "12abc"
@@ -399,7 +399,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub TextBoxPitch96_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub TextBoxPitch96_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TextBoxPitch96.TextChanged
 
         If Val(TextBoxPitch96.Text) > 9000 Then
             TextBoxPitch96.Text = 9000
@@ -412,7 +412,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub TrackBarTuningError_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub TrackBarTuningError_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TrackBarTuningError.Scroll
         ' Slider steps are fifths: a slider value of 7 gives 1.4.
         maxTuningError = Val(TrackBarTuningError.Value) / 5
         LabelTuningError.Text = maxTuningError.ToString
@@ -420,7 +420,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub TextBoxKeyGreat_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub TextBoxKeyGreat_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TextBoxKeyGreat.LostFocus
         Dim value As Double = Val(TextBoxKeyGreat.Text)
         ' Manual keyboards are held to 12..61 keys in the text box; the pedal handler uses 12..32.
         ' Empty text reads as 0 and is reset to 12.
@@ -434,7 +434,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub TextBoxKeyPosit_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub TextBoxKeyPosit_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TextBoxKeyPosit.LostFocus
         Dim value As Double = Val(TextBoxKeyPosit.Text)
         If value > 61 Then
             TextBoxKeyPosit.Text = 61
@@ -447,7 +447,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub TextBoxKeySwell_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub TextBoxKeySwell_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TextBoxKeySwell.LostFocus
         Dim value As Double = Val(TextBoxKeySwell.Text)
         If value > 61 Then
             TextBoxKeySwell.Text = 61
@@ -459,7 +459,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub TextBoxKeyChoir_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub TextBoxKeyChoir_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TextBoxKeyChoir.LostFocus
         Dim value As Double = Val(TextBoxKeyChoir.Text)
         If value > 61 Then
             TextBoxKeyChoir.Text = 61
@@ -470,7 +470,7 @@ Partial Public Class FormMain
         manual(4).numberOfKeys = value
     End Sub
 
-    Private Sub TextBoxKeyPedal_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub TextBoxKeyPedal_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TextBoxKeyPedal.LostFocus
 
         Dim value As Double = Val(TextBoxKeyPedal.Text)
         If value > 32 Then
@@ -483,7 +483,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub Button_Show_Edit_ODF(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_Show_Edit_ODF(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Edit_ODF.Click
 
         ' The buffer is copied in only when the editor is empty, so edits already made there
         ' survive reopening.
@@ -492,14 +492,14 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub TextBoxSampleFolder_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub TextBoxSampleFolder_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TextBoxSampleSet.TextChanged
         ' Rank is indexed by rank alone, so this setting is shared by that rank on every manual.
         ' Non-numeric text stores 0.
         Rank(activeRank).sampleSet = Val(TextBoxSampleSet.Text)
     End Sub
 
 
-    Private Sub CheckBoxRelease_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub CheckBoxRelease_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CheckBoxMediumRelease.CheckedChanged
         If CheckBoxMediumRelease.Checked Then
             ' Stored as the single letters "Y" or "N", not as a Boolean.
             Rank(activeRank).withSeparateMediumRelease = "Y"
@@ -508,37 +508,37 @@ Partial Public Class FormMain
         End If
     End Sub
 
-    Private Sub RadioButton_Transpo3rd(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub RadioButton_Transpo3rd(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButtonTranspo3.CheckedChanged
         ' Values are in cents, 100 per equal-tempered semitone. 400 is four semitones (a major
         ' third), 700 a fifth, 1000 a minor seventh, and ±1200 an octave.
         stopRank(activeManual, activeRank).transpo = 400
     End Sub
-    Private Sub RadioButton_Transpo0(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub RadioButton_Transpo0(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButtonTranspo0.CheckedChanged
         stopRank(activeManual, activeRank).transpo = 0
 
 
     End Sub
-    Private Sub RadioButton_Transpo5th(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub RadioButton_Transpo5th(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButtonTranspo5.CheckedChanged
         stopRank(activeManual, activeRank).transpo = 700
 
     End Sub
-    Private Sub RadioButton_Transpo7th(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub RadioButton_Transpo7th(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButtonTranspo7.CheckedChanged
         stopRank(activeManual, activeRank).transpo = 1000
     End Sub
-    Private Sub RadioButton_OctaveUp(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub RadioButton_OctaveUp(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButtonOctaveUp.CheckedChanged
         stopRank(activeManual, activeRank).transpo = 1200
     End Sub
-    Private Sub RadioButton_OctaveDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub RadioButton_OctaveDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButtonOctaveDown.CheckedChanged
         stopRank(activeManual, activeRank).transpo = -1200
 
     End Sub
 
-    Private Sub TextBoxDisplayedName_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub TextBoxDisplayedName_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TextBoxDisplayedName.TextChanged
         stopRank(activeManual, activeRank).displayedName = TextBoxDisplayedName.Text
     End Sub
 
 
-    Private Sub AllSwellIsEnclosed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub AllSwellIsEnclosed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles AllSwellIsEnclosedMenu.Click
 
         ' The menu tick is toggled by hand here. Unchecking only clears the tick; ranks keep the
         ' enclosure already assigned.
@@ -555,7 +555,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub AllPositiveIsEnclosed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub AllPositiveIsEnclosed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles AllPositiveIsEnclosedMenu.Click
         AllPositiveIsEnclosedMenu.Checked = Not AllPositiveIsEnclosedMenu.Checked
         If AllPositiveIsEnclosedMenu.Checked Then
             For i As Integer = 0 To nbr_Of_Ranks - 1
@@ -567,7 +567,7 @@ Partial Public Class FormMain
     End Sub
 
 
-    Private Sub AllChoirIsEnclosed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub AllChoirIsEnclosed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles AllChoirIsEnclosedMenu.Click
         AllChoirIsEnclosedMenu.Checked = Not AllChoirIsEnclosedMenu.Checked
         If AllChoirIsEnclosedMenu.Checked Then
             For i As Integer = 0 To nbr_Of_Ranks - 1

@@ -26,7 +26,7 @@ Partial Public Class FormMain
         End If
     End Sub
 
-    Private Sub CheckBoxIsEnclosed_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxIsEnclosed_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxIsEnclosed.CheckedChanged
 
         ' Only checking acts here. Unchecking the box leaves the stored enclosure as it was.
         If CheckBoxIsEnclosed.Checked = True Then
@@ -40,7 +40,7 @@ Partial Public Class FormMain
 
     End Sub
 
-    Private Sub Prepare_CustomOrgan_Settings(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Prepare_CustomOrgan_Settings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Save_Custom_Organ_Settings.Click, ButtonSaveCOD.Click
 
         ' The call order is the section order in the saved file. The console part comes first
         ' because it empties RTBox, and the save comes last so it gets all the text.

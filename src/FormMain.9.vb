@@ -10,7 +10,7 @@ Partial Public Class FormMain
     ''' key is missing. Layout is read first, and then ranks, stops and couplers are read only if
     ''' the file's pattern matches the loaded one.
     ''' </summary>
-    Sub Load_CustomOrgan_Setting(sender As Object, e As System.EventArgs)
+    Sub Load_CustomOrgan_Setting(sender As Object, e As System.EventArgs) Handles Menu_Load_Custom_Organ_Setting.Click
         Dim i As Object
         Dim j As Object
         Dim section As Object
