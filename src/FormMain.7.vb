@@ -430,7 +430,7 @@ Partial Public Class FormMain
         If value < 12 Then
             TextBoxKeyGreat.Text = 12
         End If
-        manual(1).numberOfKeys = value
+        manual(1).numberOfKeys = Val(TextBoxKeyGreat.Text)
     End Sub
 
 
@@ -442,7 +442,7 @@ Partial Public Class FormMain
         If value < 12 Then
             TextBoxKeyPosit.Text = 12
         End If
-        manual(3).numberOfKeys = value
+        manual(3).numberOfKeys = Val(TextBoxKeyPosit.Text)
 
     End Sub
 
@@ -455,7 +455,7 @@ Partial Public Class FormMain
         If value < 12 Then
             TextBoxKeySwell.Text = 12
         End If
-        manual(2).numberOfKeys = value
+        manual(2).numberOfKeys = Val(TextBoxKeySwell.Text)
     End Sub
 
 
@@ -467,7 +467,7 @@ Partial Public Class FormMain
         If value < 12 Then
             TextBoxKeyChoir.Text = 12
         End If
-        manual(4).numberOfKeys = value
+        manual(4).numberOfKeys = Val(TextBoxKeyChoir.Text)
     End Sub
 
     Private Sub TextBoxKeyPedal_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TextBoxKeyPedal.LostFocus
@@ -479,7 +479,7 @@ Partial Public Class FormMain
         If value < 12 Then
             TextBoxKeyPedal.Text = 12
         End If
-        manual(0).numberOfKeys = value
+        manual(0).numberOfKeys = Val(TextBoxKeyPedal.Text)
     End Sub
 
 

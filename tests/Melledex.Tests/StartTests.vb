@@ -6,11 +6,11 @@ Public Class StartTests
     Sub MainWindowOpensWithStopBoxesAndMenus()
         Dim form = OpenMainForm()
         Assert.Equal("MAKE YOUR CUSTOM ORGAN 2012", form.Text)
-        Dim panelRank = Find(Of Panel)(form, "PanelRank")
+        Dim panelRank = form.PanelRank
         For n = 1 To 90
             Assert.True(panelRank.Controls.ContainsKey("cb" & Format(n, "00")) Or panelRank.Controls.ContainsKey("CB" & Format(n, "00")), "stop box " & n)
         Next
-        Dim menus = Find(Of MenuStrip)(form, "MenuStrip1").Items.Cast(Of ToolStripItem).Select(Function(i) i.Text).ToList
+        Dim menus = form.MenuStrip1.Items.Cast(Of ToolStripItem).Select(Function(i) i.Text).ToList
         Assert.Contains("Organs", menus)
         Assert.Contains("Options", menus)
         Assert.Contains("Parameters", menus)

@@ -23,6 +23,13 @@ Module TestSupport
         Return CType(form.Controls.Find(name, True)(0), T)
     End Function
 
+    ''' <summary>A mouse button pressed and released on a control (a stop box).</summary>
+    Sub Press(ByVal box As Control, ByVal button As MouseButtons)
+        Dim args As New MouseEventArgs(button, 1, 5, 5, 0)
+        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {args})
+        GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {args})
+    End Sub
+
     ''' <summary>
     ''' Runs action, answering each dialog it opens with the next answer: a path is typed into a
     ''' file dialog's "File name:" box before Open / Save is clicked; a message box is closed with
