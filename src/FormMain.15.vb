@@ -13,6 +13,10 @@ Partial Public Class FormMain
         uniqueID = Val(TextBoxUniqueID.Text)
     End Sub
 
+    Private Sub NumericSwellBox_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericSwellBox.ValueChanged
+        stopRank(activeManual, activeRank).swellBoxModel = NumericSwellBox.Value
+    End Sub
+
     Private Sub SoundActivated_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SoundActivatedToolStripMenuItem.Click
         SoundActivatedToolStripMenuItem.Checked = Not SoundActivatedToolStripMenuItem.Checked
         soundOn = SoundActivatedToolStripMenuItem.Checked

@@ -131,6 +131,7 @@ Partial Class FormMain
         Me.RTBox.Name = "RTBox"
         Me.RTBox.Size = New System.Drawing.Size(286, 169)
         Me.RTBox.TabIndex = 15
+        Me.RTBox.WordWrap = False
         Me.RTBox.Text = ""
         '
         'Panel1

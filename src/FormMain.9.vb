@@ -526,9 +526,8 @@ Partial Public Class FormMain
             PanelSamples_Paint(Nothing, Nothing)
             PanelRank_Paint(Nothing, Nothing)
             PanelParamStop_Paint(Nothing, Nothing)
-            ' patternName is not upper-cased here, so a pattern that matched only when case was
-            ' ignored takes this branch and shows the reload message.
-            If requiredPattern <> patternName Then
+            ' Compared in upper case, as the pattern check above.
+            If requiredPattern <> patternName.ToUpper Then
                 FormODF.RTB.Text = "Please, load the right pattern (" & requiredPattern & ") and try again.".ToUpper
             Else
                 FormODF.RTB.Text = "Please, check your organ (authorised manuals, number of notes, enclosures ...) then press ""CREATE CUSTOM ORGAN""".ToUpper
