@@ -1,4 +1,5 @@
 Imports System.Collections.Generic
+Imports System.IO
 Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -8,8 +9,16 @@ Imports System.Reflection
 ''' </summary>
 Module TestSupport
 
-    ''' <summary>A new main window (the program's default instance), shown.</summary>
+    ''' <summary>
+    ''' A new main window (the program's default instance), shown. The templates built beside the
+    ''' tests are copied where the program opens them: "pat files" in the test host's folder.
+    ''' </summary>
     Function OpenMainForm() As Melledex.FormMain
+        Dim used = Path.Combine(Application.StartupPath, "pat files")
+        Directory.CreateDirectory(used)
+        For Each template In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "pat files"))
+            File.Copy(template, Path.Combine(used, Path.GetFileName(template)), True)
+        Next
         Melledex.My.MyProject.Forms.FormMain = Nothing
         Melledex.My.MyProject.Forms.FormODF = Nothing
         Dim form As Melledex.FormMain = Melledex.My.MyProject.Forms.FormMain
