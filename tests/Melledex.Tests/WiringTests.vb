@@ -1,4 +1,5 @@
 Imports System.Drawing
+Imports System.IO
 Imports System.Reflection
 Imports Melledex.structures
 
@@ -19,6 +20,28 @@ Public Class WiringTests
         Assert.False(stopRank(Melledex.FormMain.Great, 56).boxChecked)
         Assert.Equal(Color.LightGreen, form.CB57.BackColor)
         Assert.Equal("0", form.TextBoxNbTotalStops.Text)
+    End Sub
+
+    <Fact>
+    Sub HeldStopPlaysASampleOfItsRankWhenSoundIsOn()
+        Dim form = OpenMainForm()
+        form.MenuOpenDefaultTemplate.PerformClick()
+        Dim sampleSets = Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString("N"))
+        Dim folder = Path.Combine(sampleSets, Format(Val(Rank(0).sampleSet), "000000"), Rank(0).rankFolder)
+        Directory.CreateDirectory(folder)
+        ' a RIFF header of 8-bit mono PCM at 8000 Hz and 4 silent samples
+        Dim wave As New MemoryStream
+        Using writer As New BinaryWriter(wave)
+            writer.Write("RIFF".ToCharArray) : writer.Write(40) : writer.Write("WAVEfmt ".ToCharArray) : writer.Write(16)
+            writer.Write(CShort(1)) : writer.Write(CShort(1)) : writer.Write(8000) : writer.Write(8000) : writer.Write(CShort(1)) : writer.Write(CShort(8))
+            writer.Write("data".ToCharArray) : writer.Write(4) : writer.Write(New Byte() {128, 128, 128, 128})
+        End Using
+        File.WriteAllBytes(Path.Combine(folder, "050-d.wav"), wave.ToArray)
+        form.prefSampleSetFolder = sampleSets
+        form.SoundActivatedToolStripMenuItem.PerformClick()
+        Press(form.cb01, MouseButtons.Left)
+        Assert.True(form.soundOn)
+        Assert.EndsWith("050-d.wav", form.soundFile)
     End Sub
 
     <Fact>
