@@ -114,6 +114,22 @@ Public Class WiringTests
     End Sub
 
     <Fact>
+    Sub EachHelpTopicShowsItsTextInTheUserInterfaceLanguage()
+        Dim form = OpenMainForm()
+        Dim topics = {form.MenuEnclosedManuals, form.TrebleAndBassPitchToolStripMenuItem, form.MenuPipesLayout, form.MenuSelectUnselectAStop,
+                      form.MenuMixingStopsFromDifferentSamplesets, form.MenuShortMediumNormalRelease, form.MenuNoises, form.MenuTremulants}
+        Dim english = Answering(Sub() Array.ForEach(topics, Sub(topic) topic.PerformClick()), "", "", "", "", "", "", "", "")
+        structures.French = True
+        Try
+            Dim inFrench = Answering(Sub() form.MenuEnclosedManuals.PerformClick(), "")
+            Assert.Equal(8, english.Distinct.Count)
+            Assert.StartsWith("Vous pouvez enfermer", inFrench.Single)
+        Finally
+            structures.French = False
+        End Try
+    End Sub
+
+    <Fact>
     Sub DrawstopStyleItemSelectsItsStyle()
         Dim form = OpenMainForm()
         form.WoodLargeMenuItem.PerformClick()
