@@ -130,6 +130,15 @@ Public Class WiringTests
     End Sub
 
     <Fact>
+    Sub OptionsEncloseAndTremulateAWholeManual()
+        Dim form = OpenMainForm()
+        form.AllSwellIsEnclosedMenu.PerformClick()
+        form.AllPositiveWithTremMenu.PerformClick()
+        Assert.Equal({form.swBoxID(2), 1}, {CObj(stopRank(2, 7).enclosure), CObj(stopRank(2, 7).swellBoxModel)})
+        Assert.Equal({manual(3).tremID, 1}, {stopRank(3, 7).tremulantID, stopRank(3, 7).tremulantModel})
+    End Sub
+
+    <Fact>
     Sub DrawstopStyleItemSelectsItsStyle()
         Dim form = OpenMainForm()
         form.WoodLargeMenuItem.PerformClick()
