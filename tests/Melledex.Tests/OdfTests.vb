@@ -70,8 +70,7 @@ Public Class OdfTests
     <Fact>
     Sub UnregisteredPersonalPatternIsRefused()
         Dim form = OpenMainForm()
-        Dim file = Path.Combine(Application.StartupPath, "pat files", "odf-" & Guid.NewGuid.ToString("N") & ".pat")
-        IO.File.WriteAllText(file, "[RANK_00]" & vbLf & "rankName=Flute 8" & vbLf & "sampleSet=3001" & vbLf & "sampleFolder=Mine/Flute8" & vbLf)
+        Dim file = WritePersonalPattern("[RANK_00]" & vbLf & "rankName=Flute 8" & vbLf & "sampleSet=3001" & vbLf & "sampleFolder=Mine/Flute8" & vbLf)
         Try
             Answering(Sub() form.MenuOpenPersonalTemplate.PerformClick(), file)
             Press(form.cb01, MouseButtons.Left)

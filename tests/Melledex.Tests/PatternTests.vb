@@ -97,14 +97,4 @@ Public Class PatternTests
         End Try
     End Sub
 
-    ''' <summary>
-    ''' A personal pattern in the "pat files" folder, where the dialog starts and open_a_pattern
-    ''' reads it.
-    ''' </summary>
-    Private Function WritePersonalPattern(ByVal text As String) As String
-        Dim file = Path.Combine(Application.StartupPath, "pat files", "test-" & Guid.NewGuid.ToString("N") & ".pat")
-        IO.File.WriteAllText(file, text)
-        Return file
-    End Function
-
 End Class

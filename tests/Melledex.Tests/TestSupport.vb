@@ -27,9 +27,14 @@ Module TestSupport
         Return form
     End Function
 
-    ''' <summary>A control of the main window by its name, wherever it sits.</summary>
-    Function Find(Of T As Control)(ByVal form As Form, ByVal name As String) As T
-        Return CType(form.Controls.Find(name, True)(0), T)
+    ''' <summary>
+    ''' A personal pattern in the "pat files" folder, where the dialog starts and open_a_pattern
+    ''' reads it.
+    ''' </summary>
+    Function WritePersonalPattern(ByVal text As String) As String
+        Dim file = Path.Combine(Application.StartupPath, "pat files", "test-" & Guid.NewGuid.ToString("N") & ".pat")
+        IO.File.WriteAllText(file, text)
+        Return file
     End Function
 
     ''' <summary>A mouse button pressed and released on a control (a stop box).</summary>
