@@ -229,6 +229,11 @@ Partial Public Class FormMain
             If CheckBoxCoupler31.Checked = True Then .Text += vbLf + "c31=Y"
             If CheckBoxCoupler32.Checked = True Then .Text += vbLf + "c32=Y"
             If CheckBoxCoupler33.Checked = True Then .Text += vbLf + "c33=Y"
+            If CheckBoxCoupler34.Checked = True Then .Text += vbLf + "c34=Y"
+            If CheckBoxCoupler35.Checked = True Then .Text += vbLf + "c35=Y"
+            If CheckBoxCoupler36.Checked = True Then .Text += vbLf + "c36=Y"
+            If CheckBoxCoupler37.Checked = True Then .Text += vbLf + "c37=Y"
+            If CheckBoxCoupler38.Checked = True Then .Text += vbLf + "c38=Y"
             .Text += vbLf
         End With
     End Sub

@@ -454,7 +454,7 @@ Partial Public Class FormMain
             section = "COUPLERS"
             defaultValue = "N"
             keyName = "c01"
-            ' Keys c01 to c30 map one to one onto CheckBoxCoupler01 to 30. A box is only ever
+            ' Keys c01 to c38 map one to one onto CheckBoxCoupler01 to 38. A box is only ever
             ' checked here, so a coupler already checked stays checked when the file says "N".
             If read_ini(cod_File, section, keyName, defaultValue).toupper = "Y" Then CheckBoxCoupler01.Checked = True
             keyName = "c02"
@@ -515,6 +515,22 @@ Partial Public Class FormMain
             If read_ini(cod_File, section, keyName, defaultValue).toupper = "Y" Then CheckBoxCoupler29.Checked = True
             keyName = "c30"
             If read_ini(cod_File, section, keyName, defaultValue).toupper = "Y" Then CheckBoxCoupler30.Checked = True
+            keyName = "c31"
+            If read_ini(cod_File, section, keyName, defaultValue).toupper = "Y" Then CheckBoxCoupler31.Checked = True
+            keyName = "c32"
+            If read_ini(cod_File, section, keyName, defaultValue).toupper = "Y" Then CheckBoxCoupler32.Checked = True
+            keyName = "c33"
+            If read_ini(cod_File, section, keyName, defaultValue).toupper = "Y" Then CheckBoxCoupler33.Checked = True
+            keyName = "c34"
+            If read_ini(cod_File, section, keyName, defaultValue).toupper = "Y" Then CheckBoxCoupler34.Checked = True
+            keyName = "c35"
+            If read_ini(cod_File, section, keyName, defaultValue).toupper = "Y" Then CheckBoxCoupler35.Checked = True
+            keyName = "c36"
+            If read_ini(cod_File, section, keyName, defaultValue).toupper = "Y" Then CheckBoxCoupler36.Checked = True
+            keyName = "c37"
+            If read_ini(cod_File, section, keyName, defaultValue).toupper = "Y" Then CheckBoxCoupler37.Checked = True
+            keyName = "c38"
+            If read_ini(cod_File, section, keyName, defaultValue).toupper = "Y" Then CheckBoxCoupler38.Checked = True
 
             ' After loading, manual 1 is selected with the Great radio button, and the active rank
             ' is set to nbr_Of_Ranks.

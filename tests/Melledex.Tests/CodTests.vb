@@ -31,7 +31,7 @@ Public Class CodTests
         form.NumericSwellBox.Value = 2
         Scroll(form.TrackBarVolume96, -6)
         form.CheckBoxCoupler04.Checked = True
-        form.CheckBoxCoupler16.Checked = True
+        form.CheckBoxCoupler35.Checked = True
         form.Button_create_ODF.PerformClick()
         Answering(Sub() form.Menu_Save_Custom_Organ_Settings.PerformClick(), file)
         Return file
@@ -62,7 +62,7 @@ Public Class CodTests
             Assert.True(.boxChecked)
             Assert.Equal({form.swBoxID(2), 2, -6}, {CObj(.enclosure), CObj(.swellBoxModel), CObj(.volume96)})
         End With
-        Assert.True(form.CheckBoxCoupler04.Checked And form.CheckBoxCoupler16.Checked)
+        Assert.True(form.CheckBoxCoupler04.Checked And form.CheckBoxCoupler35.Checked)
         Assert.Equal("2", form.TextBoxNbTotalStops.Text)
         Assert.Equal(Color.Orange, form.cb02.BackColor)
         Assert.StartsWith("PLEASE, CHECK YOUR ORGAN", Melledex.My.MyProject.Forms.FormODF.RTB.Text)
