@@ -17,6 +17,24 @@ Partial Public Class FormMain
         stopRank(activeManual, activeRank).swellBoxModel = NumericSwellBox.Value
     End Sub
 
+    Private Sub NumericPipesLayout_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericPipesLayout.ValueChanged
+        stopRank(activeManual, activeRank).pipesLayout = NumericPipesLayout.Value
+    End Sub
+
+    ' Options > Load background image: a picture of one's own as background 6, as the .COD loader
+    ' restores it from imageFile.
+    Private Sub MenuCustomImg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCustomImg.Click
+        OpenFileDialog1.FileName = String.Empty
+        OpenFileDialog1.DefaultExt = "jpg"
+        OpenFileDialog1.Filter = "Pictures (*.jpg;*.png;*.bmp)|*.jpg;*.jpeg;*.png;*.bmp"
+        If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            PictureBoxBkGrnd6_Click(Nothing, Nothing)
+            customImage.file = OpenFileDialog1.FileName
+            customImage.name = OpenFileDialog1.SafeFileName
+            PictureBoxBkGrnd6.Image = Bitmap.FromFile(customImage.file)
+        End If
+    End Sub
+
     Private Sub SoundActivated_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SoundActivatedToolStripMenuItem.Click
         SoundActivatedToolStripMenuItem.Checked = Not SoundActivatedToolStripMenuItem.Checked
         soundOn = SoundActivatedToolStripMenuItem.Checked

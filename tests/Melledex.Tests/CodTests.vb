@@ -18,6 +18,11 @@ Public Class CodTests
         form.NumericGreat.Value = 4
         form.NumericScreenw.Value = 1200
         form.WoodLargeMenuItem.PerformClick()
+        Dim picture = Path.ChangeExtension(file, ".png")
+        Using bitmap As New Bitmap(8, 8)
+            bitmap.Save(picture, Imaging.ImageFormat.Png)
+        End Using
+        Answering(Sub() form.MenuCustomImg.PerformClick(), picture)
         Press(form.cb02, MouseButtons.Left)
         form.TextBoxDisplayedName.Text = "Bourdon"
         form.TextBoxPitch36.Text = "15"
@@ -41,7 +46,9 @@ Public Class CodTests
     Sub SavedSettingsComeBackOnTheSamePattern()
         Dim file = SavedOrgan(OpenMainForm())
         Dim knobX = stopKnob(0).x
-        Assert.Contains("imageName=" & customImage.name, System.IO.File.ReadAllLines(file))
+        Dim picture = Path.ChangeExtension(file, ".png")
+        Assert.Contains("<BackgroundImageFilename>background_Images/" & Path.GetFileName(picture) & "</BackgroundImageFilename>", Melledex.My.MyProject.Forms.FormODF.RTB.Text)
+        Assert.Contains("imageFile=" & picture, System.IO.File.ReadAllLines(file))
         Dim form = OpenMainForm()
         form.MenuOpenDefaultTemplate.PerformClick()
         Answering(Sub() form.Menu_Load_Custom_Organ_Setting.PerformClick(), file)
@@ -51,6 +58,7 @@ Public Class CodTests
         Assert.Equal(4D, form.NumericGreat.Value)
         Assert.Equal(1200D, form.NumericScreenw.Value)
         Assert.True(form.WoodLargeMenuItem.Checked)
+        Assert.Equal(6, form.bkGroundStyle)
         Assert.True(knobX > 0)
         Assert.Equal(knobX, stopKnob(0).forcedX)
         With stopRank(1, 1)

@@ -15,6 +15,7 @@ Public Class OdfTests
         form.RadioButtonSwell.Checked = True
         Press(form.cb04, MouseButtons.Left)
         form.CheckBoxIsEnclosed.Checked = True
+        form.NumericPipesLayout.Value = 4
         form.CheckBoxCoupler08.Checked = True
         form.CheckBoxCoupler17.Checked = True
 
@@ -28,6 +29,7 @@ Public Class OdfTests
         Assert.Equal({"1", "2", "3"}, Values(doc, "division/DivisionCode"))
         Assert.Equal({"3"}, Values(doc, "enclosure/EnclosureCode"))
         Assert.Equal({"", "", "3"}, Values(doc, "rank/Encl_EnclosureCode"))
+        Assert.Equal({"1", "1", "4"}, Values(doc, "rank/Position_LayoutOfPipesOnWindchestCode"))
         Assert.Equal({"2"}, Values(doc, "tremulant/TremulantCode"))
         Assert.Equal({"", "2", ""}, Values(doc, "rank/Trem_TremulantCode"))
         Assert.Equal({"1006", "1111"}, Values(doc, "coupler/CouplerCode"))
