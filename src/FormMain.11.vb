@@ -144,11 +144,13 @@ Partial Public Class FormMain
 
     Private Sub CheckBox_tremulant_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        stopRank(activeManual, activeRank).tremulantID = manual(activeManual).tremID
-        LabelTremulant.Text = manual(activeManual).tremID.ToString
-
-        stopRank(activeManual, activeRank).tremulantID = 0
-        LabelTremulant.Text = ""
+        If CType(sender, CheckBox).Checked Then
+            stopRank(activeManual, activeRank).tremulantID = manual(activeManual).tremID
+            LabelTremulant.Text = manual(activeManual).tremID.ToString
+        Else
+            stopRank(activeManual, activeRank).tremulantID = 0
+            LabelTremulant.Text = ""
+        End If
 
     End Sub
 
@@ -458,9 +460,9 @@ Partial Public Class FormMain
         customImage.required = "001154"
         customImage.folder = "background_Images/"
 
-        ' Only the style-1 file name is swapped here; any other name already set is kept with the
-        ' new folder.
-        If customImage.name = "SeamlessBackgrounds-WoodPanelling-HorizontalGrain-001.png" Then
+        ' Coming from backgrounds 1 to 5, their file name is swapped for this background's picture;
+        ' a name already set for background 6 is kept.
+        If backImgObj IsNot PictureBoxBkGrnd6 Then
             customImage.name = "Orgue St-Louis Invalides 1016-680.jpg"
         End If
 
@@ -475,9 +477,6 @@ Partial Public Class FormMain
 
         Dim fileName As String
 
-        ' The reset happens before the dialog, so cancelling still leaves a cleared organ.
-        init_All_New()
-
         fileName = System.String.Empty
         OpenFileDialog1.FileName = fileName
         OpenFileDialog1.InitialDirectory = Application.StartupPath & "\pat files"
@@ -485,9 +484,10 @@ Partial Public Class FormMain
         OpenFileDialog1.Filter = "Sample Set Pattern (*.PAT)|*.PAT"
 
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            ' The organ is reset only once a pattern is chosen, so cancelling keeps it.
+            init_All_New()
             fileName = OpenFileDialog1.FileName
-            ' SafeFileName has no path, and open_a_pattern looks this name up in the pat files
-            ' folder.
+            ' SafeFileName has no path; open_a_pattern is given the full path of the chosen file.
             patternName = OpenFileDialog1.SafeFileName
             iniFile = fileName
         Else
@@ -495,7 +495,7 @@ Partial Public Class FormMain
         End If
 
         TextBoxPatternName.Text = patternName
-        open_a_pattern(patternName)
+        open_a_pattern(fileName)
 
         ' Applied only after loading, so the pattern load cannot re-enable custom sample set
         ' output when unregistered.
@@ -549,9 +549,9 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub open_a_pattern(ByVal patName)
-        ' This always rebuilds iniFile from the pat files folder and the bare pattern name,
-        ' replacing any path the caller set before.
-        iniFile = Application.StartupPath & "\pat files\" & patName
+        ' A bare pattern name is looked up in the pat files folder, replacing any path the caller
+        ' set before; a full path is kept as it is.
+        iniFile = System.IO.Path.Combine(Application.StartupPath & "\pat files", patName)
 
         ' Load all datas
         '----------------

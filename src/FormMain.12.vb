@@ -222,7 +222,7 @@ Partial Public Class FormMain
         Dim duration As Integer = CInt(Val(TextBoxMediumDuration.Text))
         ' Only 1 to 1999 reaches the rank, the same range the Leave handler enforces. Values of 0,
         ' below 0, or 2000 and up leave the stored duration unchanged.
-        If duration > 0 And duration < manualBasicCode Then
+        If duration > 0 And duration < 2000 Then
             Rank(activeRank).mediumDuration = duration
         End If
     End Sub

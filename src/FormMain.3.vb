@@ -18,7 +18,7 @@ Partial Public Class FormMain
         Button_Edit_ODF.BackColor = Color.IndianRed
         Button_Edit_ODF.Refresh()
         Button_Save_ODF.BackColor = Color.IndianRed
-        Button_Edit_ODF.Refresh()
+        Button_Save_ODF.Refresh()
         rankID = 1
 
         'A. compute the positions where to display the knobs and the box in the control panel

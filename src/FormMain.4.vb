@@ -18,8 +18,8 @@ Partial Public Class FormMain
 
         FormODF.RTB.Text += vbLf & "<Sys_ObjectID>1</Sys_ObjectID>"
         FormODF.RTB.Text += vbLf & "<UniqueOrganID>" & uniqueID & "</UniqueOrganID>"
-        FormODF.RTB.Text += vbLf & "<Name>" & TextBoxOrganName.Text & " [Make Your Custom Organ]</Name>"
-        FormODF.RTB.Text += vbLf & "<ShortName>" & TextBoxOrganName.Text & "</ShortName>"
+        FormODF.RTB.Text += vbLf & "<Name>" & System.Security.SecurityElement.Escape(TextBoxOrganName.Text) & " [Make Your Custom Organ]</Name>"
+        FormODF.RTB.Text += vbLf & "<ShortName>" & System.Security.SecurityElement.Escape(TextBoxOrganName.Text) & "</ShortName>"
         FormODF.RTB.Text += vbLf & "<OrganDefinitionFilenameExcludingExtension>FENVEREX 2013</OrganDefinitionFilenameExcludingExtension>"
         FormODF.RTB.Text += vbLf & "<CurrentHauptwerkVersion>4</CurrentHauptwerkVersion>"
         FormODF.RTB.Text += vbLf & "<SampleRateCode>2</SampleRateCode>"

@@ -23,7 +23,7 @@ Partial Public Class FormMain
 
             '-         Update the organ path
             '           get the top installation path
-            FolderBrowserDialog1.ShowDialog()
+            If FolderBrowserDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
             ODF_Path = FolderBrowserDialog1.SelectedPath
         End If
 

@@ -8,6 +8,10 @@ Public Class OdfTests
     Sub CreatedOrganHoldsItsStopsDivisionsEnclosureTremulantAndCouplers()
         Dim form = OpenMainForm()
         form.MenuOpenDefaultTemplate.PerformClick()
+        form.TextBoxOrganName.Text = "Bach & Sons <1>"
+        For Each background In {form.PictureBoxBkGrnd2, form.PictureBoxBkGrnd6}
+            background.GetType.GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(background, {EventArgs.Empty})
+        Next
         form.CheckBox_Add_Swell.Checked = True
         Press(form.cb02, MouseButtons.Left)
         Press(form.cb03, MouseButtons.Left)
@@ -22,6 +26,8 @@ Public Class OdfTests
         Answering(Sub() form.Button_create_ODF.PerformClick())
 
         Dim doc = ParsedODF()
+        Assert.Equal({"Bach & Sons <1>"}, Values(doc, "_general/ShortName"))
+        Assert.Equal({"background_Images/Orgue St-Louis Invalides 1016-680.jpg"}, Values(doc, "customdisplaypage/BackgroundImageFilename"))
         Assert.Equal({"2101", "2102", "2203"}, Values(doc, "stoprank/StopCode"))
         Assert.Equal(Values(doc, "stoprank/StopCode"), Values(doc, "stop/StopCode"))
         Assert.Equal({"1", "2", "3"}, Values(doc, "rank/RankID"))

@@ -67,6 +67,11 @@ Public Class PatternTests
         Dim form = OpenMainForm()
         Dim file = WritePersonalPattern("[RANK_00]" & vbLf & "rankName=Flute 8" & vbLf & "sampleSet=3001" & vbLf & "sampleFolder=Mine/Flute8" & vbLf)
         Try
+            form.MenuOpenDefaultTemplate.PerformClick()
+            Press(form.cb02, MouseButtons.Left)
+            Answering(Sub() form.MenuOpenPersonalTemplate.PerformClick(), "")
+            Assert.True(stopRank(Melledex.FormMain.Great, 1).boxChecked)
+            Assert.Equal("FENVEREX 2013.pat", form.patternName)
             Answering(Sub() form.MenuOpenPersonalTemplate.PerformClick(), file)
             Assert.Equal(Path.GetFileName(file), form.patternName)
             Assert.Equal("Flute 8", form.cb01.Text)

@@ -27,12 +27,9 @@ Module TestSupport
         Return form
     End Function
 
-    ''' <summary>
-    ''' A personal pattern in the "pat files" folder, where the dialog starts and open_a_pattern
-    ''' reads it.
-    ''' </summary>
+    ''' <summary>A personal pattern kept outside the "pat files" folder, where a user may keep it.</summary>
     Function WritePersonalPattern(ByVal text As String) As String
-        Dim file = Path.Combine(Application.StartupPath, "pat files", "test-" & Guid.NewGuid.ToString("N") & ".pat")
+        Dim file = Path.Combine(Path.GetTempPath, "test-" & Guid.NewGuid.ToString("N") & ".pat")
         IO.File.WriteAllText(file, text)
         Return file
     End Function
@@ -46,8 +43,8 @@ Module TestSupport
 
     ''' <summary>
     ''' Runs action, answering each dialog it opens with the next answer: a path is typed into a
-    ''' file dialog's "File name:" box before Open / Save is clicked; a message box is closed with
-    ''' its first button. Returns the texts of the message boxes.
+    ''' file dialog's "File name:" box before Open / Save is clicked (an empty answer cancels it); a
+    ''' message box is closed with its first button. Returns the texts of the message boxes.
     ''' </summary>
     Function Answering(ByVal action As Action, ByVal ParamArray answers() As String) As List(Of String)
         Dim pending As New Queue(Of String)(answers)
@@ -63,7 +60,7 @@ Module TestSupport
                     ElseIf dialog.GetType.Name = "DialogForm" Then
                         Dim boxes = AllControls(dialog).OfType(Of ComboBox).Where(Function(c) c.GetType Is GetType(ComboBox)).ToList
                         boxes(1).Text = pending.Dequeue
-                        FirstButton(dialog, {"Open", "Save", "OK"}).PerformClick()
+                        FirstButton(dialog, If(boxes(1).Text = "", {"Cancel"}, {"Open", "Save", "OK"})).PerformClick()
                         Exit For
                     End If
                 Next

@@ -83,7 +83,11 @@ Public Class WiringTests
         LeaveBox(form.TextBoxKeyPedal)
         form.TextBoxKeySwell.Text = "5"
         LeaveBox(form.TextBoxKeySwell)
-        Assert.Equal({61, 32, 12}, {manual(1).numberOfKeys, manual(0).numberOfKeys, manual(2).numberOfKeys})
+        form.TextBoxKeyPosit.Text = "70"
+        LeaveBox(form.TextBoxKeyPosit)
+        form.TextBoxKeyChoir.Text = ""
+        LeaveBox(form.TextBoxKeyChoir)
+        Assert.Equal({61, 32, 12, 61, 12}, {manual(1).numberOfKeys, manual(0).numberOfKeys, manual(2).numberOfKeys, manual(3).numberOfKeys, manual(4).numberOfKeys})
         form.PanelConsole.Refresh()
         Assert.Equal("61", form.TextBoxKeyGreat.Text)
     End Sub
