@@ -5,7 +5,7 @@ Partial Class FormMain
     'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
     'Ne la modifiez pas à l'aide de l'éditeur de code.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeConsolePanels()
         Me.CheckBoxCoupler30.Size = New System.Drawing.Size(89, 17)
         Me.CheckBoxCoupler30.TabIndex = 29
         Me.CheckBoxCoupler30.Text = "Ch -Swell"

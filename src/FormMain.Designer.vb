@@ -5,7 +5,7 @@ Partial Class FormMain
     'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
     'Ne la modifiez pas à l'aide de l'éditeur de code.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeMenusAndCouplers()
         '
         'TextBoxPitch96
         '

@@ -934,9 +934,9 @@ Partial Public Class FormMain
         Me.cb27.Location = New System.Drawing.Point(341, 115)
         Me.cb27.Name = "cb27"
         Me.cb27.Size = New System.Drawing.Size(105, 15)
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
+        InitializeStopPanels()
+        InitializeMenusAndCouplers()
+        InitializeConsolePanels()
 
     End Sub
 

@@ -5,7 +5,7 @@ Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeStopPanels()
 
         Me.cb27.TabIndex = 31
         Me.cb26.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
