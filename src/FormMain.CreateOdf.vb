@@ -60,21 +60,21 @@ Partial Public Class FormMain
 
         'PEDAL
         If CheckBox_Add_Pedal.Checked Then
-            write_division(0, "PEDAL", "PEDAL", structures.console.pedalStyle, 550)
+            write_division(Pedal, "PEDAL", "PEDAL", structures.console.pedalStyle, 550)
             ProgressBar.Value += 1
             Application.DoEvents()
         End If
 
         FormODF.RTB.Text += vbLf
         ' Great is always written; the other divisions depend on their check boxes.
-        write_division(1, "GREAT", "Great", structures.console.kbdStyle, 240)
+        write_division(Great, "GREAT", "Great", structures.console.kbdStyle, 240)
 
         ' 5. SWELL
         ProgressBar.Value += 1
         Application.DoEvents()
         If CheckBox_Add_Swell.Checked Then
             FormODF.RTB.Text += vbLf
-            write_division(2, "SWELL", "Swell", structures.console.kbdStyle, 160)
+            write_division(Swell, "SWELL", "Swell", structures.console.kbdStyle, 160)
             ProgressBar.Value += 1
             Application.DoEvents()
         End If
@@ -82,7 +82,7 @@ Partial Public Class FormMain
         ' 5. Positiv
         If CheckBox_Add_Positive.Checked Then
             FormODF.RTB.Text += vbLf
-            write_division(3, "POSITIVE", "Posit", structures.console.kbdStyle, 320)
+            write_division(Positive, "POSITIVE", "Posit", structures.console.kbdStyle, 320)
             ProgressBar.Value += 1
             Application.DoEvents()
         End If
@@ -90,7 +90,7 @@ Partial Public Class FormMain
         ' 5. Choir
         If CheckBox_Add_Choir.Checked Then
             FormODF.RTB.Text += vbLf
-            write_division(4, "CHOIR", "Choir", structures.console.kbdStyle, 80)
+            write_division(choir, "CHOIR", "Choir", structures.console.kbdStyle, 80)
             ProgressBar.Value += 1
             Application.DoEvents()
         End If

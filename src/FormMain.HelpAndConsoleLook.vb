@@ -446,8 +446,8 @@ Partial Public Class FormMain
         For r = 0 To nbr_Of_Ranks - 1
             ' The manual's ID is written in both states. Unchecking leaves a non-zero ID with
             ' model 0, unlike the no-tremulant button, which also zeroes the ID.
-            stopRank(2, r).tremulantID = CShort(manual(2).tremID)
-            stopRank(2, r).tremulantModel = associateTremulant
+            stopRank(Swell, r).tremulantID = CShort(manual(Swell).tremID)
+            stopRank(Swell, r).tremulantModel = associateTremulant
         Next r
     End Sub
     ''' <summary>
@@ -464,8 +464,8 @@ Partial Public Class FormMain
             associateTremulant = 0
         End If
         For r = 0 To nbr_Of_Ranks - 1
-            stopRank(3, r).tremulantID = CShort(manual(3).tremID)
-            stopRank(3, r).tremulantModel = associateTremulant
+            stopRank(Positive, r).tremulantID = CShort(manual(Positive).tremID)
+            stopRank(Positive, r).tremulantModel = associateTremulant
         Next r
 
     End Sub

@@ -56,7 +56,7 @@ Partial Public Class FormMain
 
             ' A missing key count falls back to a character code: Asc(" ") gives 32 for manual 0
             ' and Asc("1") gives 49 for every other manual.
-            If j = 0 Then defaultValue = Asc(" ") Else defaultValue = Asc("1")
+            If j = Pedal Then defaultValue = Asc(" ") Else defaultValue = Asc("1")
             keyName = "key(" & j & ")"
             manual(j).numberOfKeys = read_ini(cod_File, section, keyName, defaultValue)
             ' The key name is built from manual(j).name, so renaming a manual makes its saved
@@ -79,11 +79,11 @@ Partial Public Class FormMain
             nbr_of_divisionals = read_ini(cod_File, section, keyName, defaultValue).ToString
             ' Only manuals 0 to 4 have a control; assigning a value outside a NumericUpDown's
             ' Minimum..Maximum throws ArgumentOutOfRangeException.
-            If j = 0 Then NumericPedal.Value = nbr_of_divisionals
-            If j = 1 Then NumericGreat.Value = nbr_of_divisionals
-            If j = 2 Then NumericSwell.Value = nbr_of_divisionals
-            If j = 3 Then NumericPositive.Value = nbr_of_divisionals
-            If j = 4 Then NumericChoir.Value = nbr_of_divisionals
+            If j = Pedal Then NumericPedal.Value = nbr_of_divisionals
+            If j = Great Then NumericGreat.Value = nbr_of_divisionals
+            If j = Swell Then NumericSwell.Value = nbr_of_divisionals
+            If j = Positive Then NumericPositive.Value = nbr_of_divisionals
+            If j = choir Then NumericChoir.Value = nbr_of_divisionals
         Next
         '
         '   GET SCREEN PARAMETERS
@@ -534,7 +534,7 @@ Partial Public Class FormMain
 
             ' After loading, manual 1 is selected with the Great radio button, and the active rank
             ' is set to nbr_Of_Ranks.
-            activeManual = 1
+            activeManual = Great
             RadioButtonGreat.Checked = True
             activeRank = nbr_Of_Ranks
             '

@@ -25,8 +25,8 @@ Partial Public Class FormMain
             FormODF.RTB.Text &= vbLf & "<CustomDisplay1_Text>PEDAL</CustomDisplay1_Text>"
 
             FormODF.RTB.Text &= vbLf & "<CustomDisplay1_ControlStyleID>" & labelstyle & "</CustomDisplay1_ControlStyleID>"
-            FormODF.RTB.Text &= vbLf & "<CustomDisplay1_PosPixels_X>" & manual(0).labelPosX & "</CustomDisplay1_PosPixels_X>"
-            FormODF.RTB.Text &= vbLf & "<CustomDisplay1_PosPixels_Y>" & manual(0).labelPosY & "</CustomDisplay1_PosPixels_Y>"
+            FormODF.RTB.Text &= vbLf & "<CustomDisplay1_PosPixels_X>" & manual(Pedal).labelPosX & "</CustomDisplay1_PosPixels_X>"
+            FormODF.RTB.Text &= vbLf & "<CustomDisplay1_PosPixels_Y>" & manual(Pedal).labelPosY & "</CustomDisplay1_PosPixels_Y>"
 
             ' nothing here
             FormODF.RTB.Text &= vbLf & "<CustomDisplay2_DisplayPageID></CustomDisplay2_DisplayPageID>"
@@ -48,8 +48,8 @@ Partial Public Class FormMain
             FormODF.RTB.Text &= vbLf & "<CustomDisplay1_Text>GREAT</CustomDisplay1_Text>"
 
             FormODF.RTB.Text &= vbLf & "<CustomDisplay1_ControlStyleID>" & labelstyle & "</CustomDisplay1_ControlStyleID>"
-            FormODF.RTB.Text &= vbLf & "<CustomDisplay1_PosPixels_X>" & manual(1).labelPosX & "</CustomDisplay1_PosPixels_X>"
-            FormODF.RTB.Text &= vbLf & "<CustomDisplay1_PosPixels_Y>" & manual(1).labelPosY & "</CustomDisplay1_PosPixels_Y>"
+            FormODF.RTB.Text &= vbLf & "<CustomDisplay1_PosPixels_X>" & manual(Great).labelPosX & "</CustomDisplay1_PosPixels_X>"
+            FormODF.RTB.Text &= vbLf & "<CustomDisplay1_PosPixels_Y>" & manual(Great).labelPosY & "</CustomDisplay1_PosPixels_Y>"
 
             ' nothing here
             FormODF.RTB.Text &= vbLf & "<CustomDisplay2_DisplayPageID></CustomDisplay2_DisplayPageID>"
@@ -72,8 +72,8 @@ Partial Public Class FormMain
             FormODF.RTB.Text &= vbLf & "<CustomDisplay1_Text>SWELL</CustomDisplay1_Text>"
 
             FormODF.RTB.Text &= vbLf & "<CustomDisplay1_ControlStyleID>" & labelstyle & "</CustomDisplay1_ControlStyleID>"
-            FormODF.RTB.Text &= vbLf & "<CustomDisplay1_PosPixels_X>" & manual(2).labelPosX & "</CustomDisplay1_PosPixels_X>"
-            FormODF.RTB.Text &= vbLf & "<CustomDisplay1_PosPixels_Y>" & manual(2).labelPosY & "</CustomDisplay1_PosPixels_Y>"
+            FormODF.RTB.Text &= vbLf & "<CustomDisplay1_PosPixels_X>" & manual(Swell).labelPosX & "</CustomDisplay1_PosPixels_X>"
+            FormODF.RTB.Text &= vbLf & "<CustomDisplay1_PosPixels_Y>" & manual(Swell).labelPosY & "</CustomDisplay1_PosPixels_Y>"
 
             ' nothing here
             FormODF.RTB.Text &= vbLf & "<CustomDisplay2_DisplayPageID></CustomDisplay2_DisplayPageID>"
@@ -96,8 +96,8 @@ Partial Public Class FormMain
             FormODF.RTB.Text &= vbLf & "<CustomDisplay1_Text>POSITIVE</CustomDisplay1_Text>"
 
             FormODF.RTB.Text &= vbLf & "<CustomDisplay1_ControlStyleID>" & labelstyle & "</CustomDisplay1_ControlStyleID>"
-            FormODF.RTB.Text &= vbLf & "<CustomDisplay1_PosPixels_X>" & manual(3).labelPosX & "</CustomDisplay1_PosPixels_X>"
-            FormODF.RTB.Text &= vbLf & "<CustomDisplay1_PosPixels_Y>" & manual(3).labelPosY & "</CustomDisplay1_PosPixels_Y>"
+            FormODF.RTB.Text &= vbLf & "<CustomDisplay1_PosPixels_X>" & manual(Positive).labelPosX & "</CustomDisplay1_PosPixels_X>"
+            FormODF.RTB.Text &= vbLf & "<CustomDisplay1_PosPixels_Y>" & manual(Positive).labelPosY & "</CustomDisplay1_PosPixels_Y>"
 
             ' nothing here
             FormODF.RTB.Text &= vbLf & "<CustomDisplay2_DisplayPageID></CustomDisplay2_DisplayPageID>"
@@ -120,8 +120,8 @@ Partial Public Class FormMain
             FormODF.RTB.Text &= vbLf & "<CustomDisplay1_Text>CHOIR</CustomDisplay1_Text>"
 
             FormODF.RTB.Text &= vbLf & "<CustomDisplay1_ControlStyleID>" & labelstyle & "</CustomDisplay1_ControlStyleID>"
-            FormODF.RTB.Text &= vbLf & "<CustomDisplay1_PosPixels_X>" & manual(4).labelPosX & "</CustomDisplay1_PosPixels_X>"
-            FormODF.RTB.Text &= vbLf & "<CustomDisplay1_PosPixels_Y>" & manual(4).labelPosY & "</CustomDisplay1_PosPixels_Y>"
+            FormODF.RTB.Text &= vbLf & "<CustomDisplay1_PosPixels_X>" & manual(choir).labelPosX & "</CustomDisplay1_PosPixels_X>"
+            FormODF.RTB.Text &= vbLf & "<CustomDisplay1_PosPixels_Y>" & manual(choir).labelPosY & "</CustomDisplay1_PosPixels_Y>"
 
             ' nothing here
             FormODF.RTB.Text &= vbLf & "<CustomDisplay2_DisplayPageID></CustomDisplay2_DisplayPageID>"

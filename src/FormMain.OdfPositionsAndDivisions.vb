@@ -18,11 +18,11 @@ Partial Public Class FormMain
         screenW = NumericScreenw.Value
         screenH = NumericScreenH.Value
         console.nbrOfGenerals = NumericGenerals.Value
-        manual(0).numberOfDivisionals = NumericPedal.Value
-        manual(1).numberOfDivisionals = NumericGreat.Value
-        manual(2).numberOfDivisionals = NumericSwell.Value
-        manual(3).numberOfDivisionals = NumericPositive.Value
-        manual(4).numberOfDivisionals = NumericChoir.Value
+        manual(Pedal).numberOfDivisionals = NumericPedal.Value
+        manual(Great).numberOfDivisionals = NumericGreat.Value
+        manual(Swell).numberOfDivisionals = NumericSwell.Value
+        manual(Positive).numberOfDivisionals = NumericPositive.Value
+        manual(choir).numberOfDivisionals = NumericChoir.Value
 
         ' generals 44 pixels apart, the Cancel switch (last + 44) still on the screen
         console.generalsPosX2 = console.generalsPosX + (console.nbrOfGenerals - 1) * 44

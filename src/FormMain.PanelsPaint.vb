@@ -13,23 +13,23 @@ Partial Public Class FormMain
         ' {1250} PIPE ORGAN CONSOLE MANUALS AND PEDAL DEFINITION
 
         ' {1260} DEFINE MANUALS and TICK DEFINITIVE MANUALS
-        CheckBox_Add_Pedal.Checked = manual(0).is_Actived
+        CheckBox_Add_Pedal.Checked = manual(Pedal).is_Actived
         ' Assigning Checked raises CheckedChanged only when the value differs. Any handler on
         ' these boxes therefore runs during painting whenever the stored flag and the box
         ' disagree.
-        CheckBox_Add_Great.Checked = manual(1).is_Actived
-        CheckBox_Add_Swell.Checked = manual(2).is_Actived
-        CheckBox_Add_Positive.Checked = manual(3).is_Actived
-        CheckBox_Add_Choir.Checked = manual(4).is_Actived
+        CheckBox_Add_Great.Checked = manual(Great).is_Actived
+        CheckBox_Add_Swell.Checked = manual(Swell).is_Actived
+        CheckBox_Add_Positive.Checked = manual(Positive).is_Actived
+        CheckBox_Add_Choir.Checked = manual(choir).is_Actived
 
         ' {1270} MANUAL KEYS
-        TextBoxKeyPedal.Text = manual(0).numberOfKeys
+        TextBoxKeyPedal.Text = manual(Pedal).numberOfKeys
         ' Option Strict Off lets numberOfKeys be assigned to Text without an explicit conversion.
         ' If it holds a number such as 61, the box shows "61".
-        TextBoxKeyGreat.Text = manual(1).numberOfKeys
-        TextBoxKeySwell.Text = manual(2).numberOfKeys
-        TextBoxKeyPosit.Text = manual(3).numberOfKeys
-        TextBoxKeyChoir.Text = manual(4).numberOfKeys
+        TextBoxKeyGreat.Text = manual(Great).numberOfKeys
+        TextBoxKeySwell.Text = manual(Swell).numberOfKeys
+        TextBoxKeyPosit.Text = manual(Positive).numberOfKeys
+        TextBoxKeyChoir.Text = manual(choir).numberOfKeys
 
     End Sub
 

@@ -8,18 +8,18 @@ Partial Public Class FormMain
         Dim rank As Integer = activeRank
         ' Each menu applies only to its own manual: Swell to 2, Positive to 3, Choir to 4. Only
         ' the active rank of the active manual is changed.
-        If AllSwellIsEnclosedMenu.Checked = True And activeManual = 2 Then
+        If AllSwellIsEnclosedMenu.Checked = True And activeManual = Swell Then
             stopRank(man, rank).enclosure = swBoxID(activeManual)
             ' This only sets the box. Clearing a menu never removes an enclosure already stored.
             CheckBoxIsEnclosed.Checked = True
             CheckBoxIsEnclosed.Refresh()
         End If
-        If AllPositiveIsEnclosedMenu.Checked = True And activeManual = 3 Then
+        If AllPositiveIsEnclosedMenu.Checked = True And activeManual = Positive Then
             stopRank(man, rank).enclosure = swBoxID(activeManual)
             CheckBoxIsEnclosed.Checked = True
             CheckBoxIsEnclosed.Refresh()
         End If
-        If AllChoirIsEnclosedMenu.Checked = True And activeManual = 4 Then
+        If AllChoirIsEnclosedMenu.Checked = True And activeManual = choir Then
             stopRank(man, rank).enclosure = swBoxID(activeManual)
             CheckBoxIsEnclosed.Checked = True
             CheckBoxIsEnclosed.Refresh()

@@ -118,7 +118,7 @@ Partial Public Class FormMain
 
             ' activeManual indexes both manual() and the first dimension of stopRank: 0 pedal, 1
             ' great, 2 swell, 3 positive, 4 choir.
-            activeManual = 1
+            activeManual = Great
         End If
         ' Runs for both the button losing and the button gaining the check. Only the checked one
         ' changes activeManual.
@@ -131,7 +131,7 @@ Partial Public Class FormMain
 
     Private Sub RadioButtonswell_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButtonswell.CheckedChanged
         If RadioButtonSwell.Checked Then
-            activeManual = 2
+            activeManual = Swell
         End If
         PanelRank_Paint(Nothing, Nothing)
         activeRank = nbr_Of_Ranks
@@ -142,7 +142,7 @@ Partial Public Class FormMain
     Private Sub RadioButtonpositive_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButtonpositive.CheckedChanged
         If RadioButtonPositive.Checked Then
 
-            activeManual = 3
+            activeManual = Positive
         End If
         PanelRank_Paint(Nothing, Nothing)
         activeRank = nbr_Of_Ranks
@@ -153,7 +153,7 @@ Partial Public Class FormMain
     Private Sub RadioButtonChoir_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButtonChoir.CheckedChanged
         If RadioButtonChoir.Checked Then
 
-            activeManual = 4
+            activeManual = choir
         End If
         PanelRank_Paint(Nothing, Nothing)
         activeRank = nbr_Of_Ranks
@@ -164,7 +164,7 @@ Partial Public Class FormMain
     Private Sub RadioButtonPedal_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButtonPedal.CheckedChanged
         If RadioButtonPedal.Checked Then
 
-            activeManual = 0
+            activeManual = Pedal
         End If
         PanelRank_Paint(Nothing, Nothing)
         activeRank = nbr_Of_Ranks
@@ -174,12 +174,12 @@ Partial Public Class FormMain
     Private Sub CheckBox_Add_Swell_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CheckBox_Add_Swell.CheckedChanged
 
         If CheckBox_Add_Swell.Checked Then
-            manual(2).is_Actived = True
+            manual(Swell).is_Actived = True
             CheckBox_Add_Swell.BackColor = Color.DarkGreen
 
             RadioButtonSwell.Enabled = True
         Else
-            manual(2).is_Actived = False
+            manual(Swell).is_Actived = False
             CheckBox_Add_Swell.BackColor = Color.LightGreen
             RadioButtonSwell.Enabled = False
 
@@ -190,44 +190,44 @@ Partial Public Class FormMain
         ' A coupler is enabled only while every keyboard it joins is active. Couplers that appear
         ' in two handlers must use the same pair in both, so toggling either keyboard gives the
         ' same result. Coupler26 uses 2 and 3 here and in the positive handler.
-        CheckBoxCoupler10.Enabled = manual(2).is_Actived
-        CheckBoxCoupler11.Enabled = manual(2).is_Actived
-        CheckBoxCoupler12.Enabled = manual(2).is_Actived
+        CheckBoxCoupler10.Enabled = manual(Swell).is_Actived
+        CheckBoxCoupler11.Enabled = manual(Swell).is_Actived
+        CheckBoxCoupler12.Enabled = manual(Swell).is_Actived
 
-        CheckBoxCoupler13.Enabled = manual(2).is_Actived And manual(0).is_Actived
-        CheckBoxCoupler14.Enabled = manual(2).is_Actived And manual(0).is_Actived
-        CheckBoxCoupler15.Enabled = manual(2).is_Actived And manual(0).is_Actived
+        CheckBoxCoupler13.Enabled = manual(Swell).is_Actived And manual(Pedal).is_Actived
+        CheckBoxCoupler14.Enabled = manual(Swell).is_Actived And manual(Pedal).is_Actived
+        CheckBoxCoupler15.Enabled = manual(Swell).is_Actived And manual(Pedal).is_Actived
 
-        CheckBoxCoupler16.Enabled = manual(2).is_Actived And manual(1).is_Actived
-        CheckBoxCoupler17.Enabled = manual(2).is_Actived And manual(1).is_Actived
-        CheckBoxCoupler18.Enabled = manual(2).is_Actived And manual(1).is_Actived
+        CheckBoxCoupler16.Enabled = manual(Swell).is_Actived And manual(Great).is_Actived
+        CheckBoxCoupler17.Enabled = manual(Swell).is_Actived And manual(Great).is_Actived
+        CheckBoxCoupler18.Enabled = manual(Swell).is_Actived And manual(Great).is_Actived
 
-        CheckBoxCoupler26.Enabled = manual(2).is_Actived And manual(3).is_Actived
+        CheckBoxCoupler26.Enabled = manual(Swell).is_Actived And manual(Positive).is_Actived
 
-        CheckBoxCoupler30.Enabled = manual(2).is_Actived And manual(4).is_Actived
+        CheckBoxCoupler30.Enabled = manual(Swell).is_Actived And manual(choir).is_Actived
 
-        CheckBoxCoupler31.Enabled = manual(2).is_Actived And manual(3).is_Actived
-        CheckBoxCoupler32.Enabled = manual(2).is_Actived And manual(3).is_Actived
-        CheckBoxCoupler33.Enabled = manual(2).is_Actived And manual(3).is_Actived
+        CheckBoxCoupler31.Enabled = manual(Swell).is_Actived And manual(Positive).is_Actived
+        CheckBoxCoupler32.Enabled = manual(Swell).is_Actived And manual(Positive).is_Actived
+        CheckBoxCoupler33.Enabled = manual(Swell).is_Actived And manual(Positive).is_Actived
 
-        CheckBoxCoupler35.Enabled = manual(2).is_Actived And manual(1).is_Actived
-
-
-        CheckBoxCoupler37.Enabled = manual(2).is_Actived And manual(4).is_Actived
+        CheckBoxCoupler35.Enabled = manual(Swell).is_Actived And manual(Great).is_Actived
 
 
-        CheckBoxCoupler38.Enabled = manual(2).is_Actived And manual(0).is_Actived
+        CheckBoxCoupler37.Enabled = manual(Swell).is_Actived And manual(choir).is_Actived
+
+
+        CheckBoxCoupler38.Enabled = manual(Swell).is_Actived And manual(Pedal).is_Actived
 
     End Sub
 
 
     Private Sub CheckBox_Add_Positive_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CheckBox_Add_Positive.CheckedChanged
         If CheckBox_Add_Positive.Checked Then
-            manual(3).is_Actived = True
+            manual(Positive).is_Actived = True
             CheckBox_Add_Positive.BackColor = Color.DarkBlue
             RadioButtonPositive.Enabled = True
         Else
-            manual(3).is_Actived = False
+            manual(Positive).is_Actived = False
             CheckBox_Add_Positive.BackColor = Color.LightSteelBlue
             RadioButtonPositive.Enabled = False
 
@@ -236,37 +236,37 @@ Partial Public Class FormMain
         TextBoxKeyPosit.BackColor = CheckBox_Add_Positive.BackColor
 
 
-        CheckBoxCoupler19.Enabled = manual(3).is_Actived And manual(1).is_Actived
-        CheckBoxCoupler20.Enabled = manual(3).is_Actived And manual(1).is_Actived
-        CheckBoxCoupler21.Enabled = manual(3).is_Actived And manual(1).is_Actived
+        CheckBoxCoupler19.Enabled = manual(Positive).is_Actived And manual(Great).is_Actived
+        CheckBoxCoupler20.Enabled = manual(Positive).is_Actived And manual(Great).is_Actived
+        CheckBoxCoupler21.Enabled = manual(Positive).is_Actived And manual(Great).is_Actived
 
 
-        CheckBoxCoupler25.Enabled = manual(3).is_Actived And manual(0).is_Actived
+        CheckBoxCoupler25.Enabled = manual(Positive).is_Actived And manual(Pedal).is_Actived
 
 
         ' Must match the swell handler's condition for the same coupler.
-        CheckBoxCoupler26.Enabled = manual(3).is_Actived And manual(2).is_Actived
+        CheckBoxCoupler26.Enabled = manual(Positive).is_Actived And manual(Swell).is_Actived
 
         ' Depends on the positive keyboard alone, like 10..12 on the swell.
-        CheckBoxCoupler27.Enabled = manual(3).is_Actived
+        CheckBoxCoupler27.Enabled = manual(Positive).is_Actived
 
 
-        CheckBoxCoupler28.Enabled = manual(3).is_Actived And manual(4).is_Actived
+        CheckBoxCoupler28.Enabled = manual(Positive).is_Actived And manual(choir).is_Actived
 
-        CheckBoxCoupler31.Enabled = manual(3).is_Actived And manual(2).is_Actived
-        CheckBoxCoupler32.Enabled = manual(3).is_Actived And manual(2).is_Actived
-        CheckBoxCoupler33.Enabled = manual(3).is_Actived And manual(2).is_Actived
+        CheckBoxCoupler31.Enabled = manual(Positive).is_Actived And manual(Swell).is_Actived
+        CheckBoxCoupler32.Enabled = manual(Positive).is_Actived And manual(Swell).is_Actived
+        CheckBoxCoupler33.Enabled = manual(Positive).is_Actived And manual(Swell).is_Actived
 
     End Sub
 
 
     Private Sub CheckBox_Add_Choir_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CheckBox_Add_Choir.CheckedChanged
         If CheckBox_Add_Choir.Checked Then
-            manual(4).is_Actived = True
+            manual(choir).is_Actived = True
             CheckBox_Add_Choir.BackColor = Color.DarkMagenta
             RadioButtonChoir.Enabled = True
         Else
-            manual(4).is_Actived = False
+            manual(choir).is_Actived = False
             CheckBox_Add_Choir.BackColor = Color.Plum
             RadioButtonChoir.Enabled = False
         End If
@@ -274,84 +274,84 @@ Partial Public Class FormMain
 
         TextBoxKeyChoir.BackColor = CheckBox_Add_Choir.BackColor
 
-        CheckBoxCoupler22.Enabled = manual(4).is_Actived And manual(1).is_Actived
-        CheckBoxCoupler23.Enabled = manual(4).is_Actived And manual(1).is_Actived
-        CheckBoxCoupler24.Enabled = manual(4).is_Actived And manual(1).is_Actived
+        CheckBoxCoupler22.Enabled = manual(choir).is_Actived And manual(Great).is_Actived
+        CheckBoxCoupler23.Enabled = manual(choir).is_Actived And manual(Great).is_Actived
+        CheckBoxCoupler24.Enabled = manual(choir).is_Actived And manual(Great).is_Actived
 
-        CheckBoxCoupler28.Enabled = manual(4).is_Actived And manual(3).is_Actived
+        CheckBoxCoupler28.Enabled = manual(choir).is_Actived And manual(Positive).is_Actived
 
-        CheckBoxCoupler29.Enabled = manual(4).is_Actived And manual(0).is_Actived
+        CheckBoxCoupler29.Enabled = manual(choir).is_Actived And manual(Pedal).is_Actived
 
 
-        CheckBoxCoupler30.Enabled = manual(4).is_Actived And manual(2).is_Actived
+        CheckBoxCoupler30.Enabled = manual(choir).is_Actived And manual(Swell).is_Actived
 
-        CheckBoxCoupler37.Enabled = manual(4).is_Actived And manual(2).is_Actived
+        CheckBoxCoupler37.Enabled = manual(choir).is_Actived And manual(Swell).is_Actived
 
         PanelCouplers_Paint(Nothing, Nothing)
     End Sub
 
 
     Private Sub CheckBox_Add_Great_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CheckBox_Add_Great.CheckedChanged
-        manual(1).is_Actived = CheckBox_Add_Great.Checked
+        manual(Great).is_Actived = CheckBox_Add_Great.Checked
 
 
-        CheckBoxCoupler04.Enabled = manual(1).is_Actived
-        CheckBoxCoupler05.Enabled = manual(1).is_Actived
-        CheckBoxCoupler06.Enabled = manual(1).is_Actived
+        CheckBoxCoupler04.Enabled = manual(Great).is_Actived
+        CheckBoxCoupler05.Enabled = manual(Great).is_Actived
+        CheckBoxCoupler06.Enabled = manual(Great).is_Actived
 
-        CheckBoxCoupler07.Enabled = manual(1).is_Actived And manual(0).is_Actived
-        CheckBoxCoupler08.Enabled = manual(1).is_Actived And manual(0).is_Actived
-        CheckBoxCoupler09.Enabled = manual(1).is_Actived And manual(0).is_Actived
+        CheckBoxCoupler07.Enabled = manual(Great).is_Actived And manual(Pedal).is_Actived
+        CheckBoxCoupler08.Enabled = manual(Great).is_Actived And manual(Pedal).is_Actived
+        CheckBoxCoupler09.Enabled = manual(Great).is_Actived And manual(Pedal).is_Actived
 
-        CheckBoxCoupler16.Enabled = manual(1).is_Actived And manual(2).is_Actived
-        CheckBoxCoupler17.Enabled = manual(1).is_Actived And manual(2).is_Actived
-        CheckBoxCoupler18.Enabled = manual(1).is_Actived And manual(2).is_Actived
+        CheckBoxCoupler16.Enabled = manual(Great).is_Actived And manual(Swell).is_Actived
+        CheckBoxCoupler17.Enabled = manual(Great).is_Actived And manual(Swell).is_Actived
+        CheckBoxCoupler18.Enabled = manual(Great).is_Actived And manual(Swell).is_Actived
 
-        CheckBoxCoupler19.Enabled = manual(1).is_Actived And manual(3).is_Actived
-        CheckBoxCoupler20.Enabled = manual(1).is_Actived And manual(3).is_Actived
-        CheckBoxCoupler21.Enabled = manual(1).is_Actived And manual(3).is_Actived
+        CheckBoxCoupler19.Enabled = manual(Great).is_Actived And manual(Positive).is_Actived
+        CheckBoxCoupler20.Enabled = manual(Great).is_Actived And manual(Positive).is_Actived
+        CheckBoxCoupler21.Enabled = manual(Great).is_Actived And manual(Positive).is_Actived
 
-        CheckBoxCoupler22.Enabled = manual(1).is_Actived And manual(4).is_Actived
-        CheckBoxCoupler23.Enabled = manual(1).is_Actived And manual(4).is_Actived
-        CheckBoxCoupler24.Enabled = manual(1).is_Actived And manual(4).is_Actived
+        CheckBoxCoupler22.Enabled = manual(Great).is_Actived And manual(choir).is_Actived
+        CheckBoxCoupler23.Enabled = manual(Great).is_Actived And manual(choir).is_Actived
+        CheckBoxCoupler24.Enabled = manual(Great).is_Actived And manual(choir).is_Actived
 
-        CheckBoxCoupler35.Enabled = manual(1).is_Actived And manual(2).is_Actived
+        CheckBoxCoupler35.Enabled = manual(Great).is_Actived And manual(Swell).is_Actived
 
 
-        CheckBoxCoupler36.Enabled = manual(1).is_Actived And manual(0).is_Actived
+        CheckBoxCoupler36.Enabled = manual(Great).is_Actived And manual(Pedal).is_Actived
 
 
     End Sub
 
 
     Private Sub CheckBox_Add_Pedal_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CheckBox_Add_Pedal.CheckedChanged
-        manual(0).is_Actived = CheckBox_Add_Pedal.Checked
+        manual(Pedal).is_Actived = CheckBox_Add_Pedal.Checked
 
 
-        CheckBoxCoupler01.Enabled = manual(0).is_Actived
-        CheckBoxCoupler02.Enabled = manual(0).is_Actived
-        CheckBoxCoupler03.Enabled = manual(0).is_Actived
+        CheckBoxCoupler01.Enabled = manual(Pedal).is_Actived
+        CheckBoxCoupler02.Enabled = manual(Pedal).is_Actived
+        CheckBoxCoupler03.Enabled = manual(Pedal).is_Actived
 
-        CheckBoxCoupler07.Enabled = manual(0).is_Actived And manual(1).is_Actived
-        CheckBoxCoupler08.Enabled = manual(0).is_Actived And manual(1).is_Actived
-        CheckBoxCoupler09.Enabled = manual(0).is_Actived And manual(1).is_Actived
-
-
-        CheckBoxCoupler13.Enabled = manual(0).is_Actived And manual(2).is_Actived
-        CheckBoxCoupler14.Enabled = manual(0).is_Actived And manual(2).is_Actived
-        CheckBoxCoupler15.Enabled = manual(0).is_Actived And manual(2).is_Actived
-
-        CheckBoxCoupler25.Enabled = manual(0).is_Actived And manual(3).is_Actived
-
-        CheckBoxCoupler29.Enabled = manual(0).is_Actived And manual(4).is_Actived
+        CheckBoxCoupler07.Enabled = manual(Pedal).is_Actived And manual(Great).is_Actived
+        CheckBoxCoupler08.Enabled = manual(Pedal).is_Actived And manual(Great).is_Actived
+        CheckBoxCoupler09.Enabled = manual(Pedal).is_Actived And manual(Great).is_Actived
 
 
-        CheckBoxCoupler34.Enabled = manual(0).is_Actived
+        CheckBoxCoupler13.Enabled = manual(Pedal).is_Actived And manual(Swell).is_Actived
+        CheckBoxCoupler14.Enabled = manual(Pedal).is_Actived And manual(Swell).is_Actived
+        CheckBoxCoupler15.Enabled = manual(Pedal).is_Actived And manual(Swell).is_Actived
 
-        CheckBoxCoupler36.Enabled = manual(0).is_Actived And manual(1).is_Actived
+        CheckBoxCoupler25.Enabled = manual(Pedal).is_Actived And manual(Positive).is_Actived
+
+        CheckBoxCoupler29.Enabled = manual(Pedal).is_Actived And manual(choir).is_Actived
 
 
-        CheckBoxCoupler38.Enabled = manual(0).is_Actived And manual(2).is_Actived
+        CheckBoxCoupler34.Enabled = manual(Pedal).is_Actived
+
+        CheckBoxCoupler36.Enabled = manual(Pedal).is_Actived And manual(Great).is_Actived
+
+
+        CheckBoxCoupler38.Enabled = manual(Pedal).is_Actived And manual(Swell).is_Actived
 
     End Sub
 
@@ -430,7 +430,7 @@ Partial Public Class FormMain
         If value < 12 Then
             TextBoxKeyGreat.Text = 12
         End If
-        manual(1).numberOfKeys = Val(TextBoxKeyGreat.Text)
+        manual(Great).numberOfKeys = Val(TextBoxKeyGreat.Text)
     End Sub
 
 
@@ -442,7 +442,7 @@ Partial Public Class FormMain
         If value < 12 Then
             TextBoxKeyPosit.Text = 12
         End If
-        manual(3).numberOfKeys = Val(TextBoxKeyPosit.Text)
+        manual(Positive).numberOfKeys = Val(TextBoxKeyPosit.Text)
 
     End Sub
 
@@ -455,7 +455,7 @@ Partial Public Class FormMain
         If value < 12 Then
             TextBoxKeySwell.Text = 12
         End If
-        manual(2).numberOfKeys = Val(TextBoxKeySwell.Text)
+        manual(Swell).numberOfKeys = Val(TextBoxKeySwell.Text)
     End Sub
 
 
@@ -467,7 +467,7 @@ Partial Public Class FormMain
         If value < 12 Then
             TextBoxKeyChoir.Text = 12
         End If
-        manual(4).numberOfKeys = Val(TextBoxKeyChoir.Text)
+        manual(choir).numberOfKeys = Val(TextBoxKeyChoir.Text)
     End Sub
 
     Private Sub TextBoxKeyPedal_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TextBoxKeyPedal.LostFocus
@@ -479,7 +479,7 @@ Partial Public Class FormMain
         If value < 12 Then
             TextBoxKeyPedal.Text = 12
         End If
-        manual(0).numberOfKeys = Val(TextBoxKeyPedal.Text)
+        manual(Pedal).numberOfKeys = Val(TextBoxKeyPedal.Text)
     End Sub
 
 
@@ -545,9 +545,9 @@ Partial Public Class FormMain
         AllSwellIsEnclosedMenu.Checked = Not AllSwellIsEnclosedMenu.Checked
         If AllSwellIsEnclosedMenu.Checked Then
             For i As Integer = 0 To nbr_Of_Ranks - 1
-                stopRank(2, i).enclosure = swBoxID(2)
+                stopRank(Swell, i).enclosure = swBoxID(Swell)
                 ' Only a model of 0 is replaced, so a model already chosen for a rank is kept.
-                If stopRank(2, i).swellBoxModel = 0 Then stopRank(2, i).swellBoxModel = 1
+                If stopRank(Swell, i).swellBoxModel = 0 Then stopRank(Swell, i).swellBoxModel = 1
             Next
             ' All three enclosure menus share this control and raise it to at least 1.
             If NumericSwellBox.Value = 0 Then NumericSwellBox.Value = 1
@@ -559,8 +559,8 @@ Partial Public Class FormMain
         AllPositiveIsEnclosedMenu.Checked = Not AllPositiveIsEnclosedMenu.Checked
         If AllPositiveIsEnclosedMenu.Checked Then
             For i As Integer = 0 To nbr_Of_Ranks - 1
-                stopRank(3, i).enclosure = swBoxID(3)
-                If stopRank(3, i).swellBoxModel = 0 Then stopRank(3, i).swellBoxModel = 1
+                stopRank(Positive, i).enclosure = swBoxID(Positive)
+                If stopRank(Positive, i).swellBoxModel = 0 Then stopRank(Positive, i).swellBoxModel = 1
             Next
             If NumericSwellBox.Value = 0 Then NumericSwellBox.Value = 1
         End If
@@ -571,8 +571,8 @@ Partial Public Class FormMain
         AllChoirIsEnclosedMenu.Checked = Not AllChoirIsEnclosedMenu.Checked
         If AllChoirIsEnclosedMenu.Checked Then
             For i As Integer = 0 To nbr_Of_Ranks - 1
-                stopRank(4, i).enclosure = swBoxID(4)
-                If stopRank(4, i).swellBoxModel = 0 Then stopRank(4, i).swellBoxModel = 1
+                stopRank(choir, i).enclosure = swBoxID(choir)
+                If stopRank(choir, i).swellBoxModel = 0 Then stopRank(choir, i).swellBoxModel = 1
             Next
             If NumericSwellBox.Value = 0 Then NumericSwellBox.Value = 1
         End If
