@@ -87,112 +87,112 @@ Partial Public Class FormMain
 
 #Region "Select Stop"
     Private Sub help_SelectUnselectAStop(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSelectUnselectAStop.Click
-        Dim madString As String
+        Dim message As String
         If French = True Then
-            madString = ""
-            madString = madString + vbCrLf + "Pour ajouter un jeu à un clavier : click gauche"
-            madString = madString + vbCrLf + "Pour enlever un jeu : click droit"
-            MsgBox(madString, 0&, "AJOUTER / ENLEVER UN JEU")
+            message = ""
+            message = message + vbCrLf + "Pour ajouter un jeu à un clavier : click gauche"
+            message = message + vbCrLf + "Pour enlever un jeu : click droit"
+            MsgBox(message, 0&, "AJOUTER / ENLEVER UN JEU")
         Else
-            madString = ""
-            madString = madString + vbCrLf + "To set a stop : click left"
-            madString = madString + vbCrLf + "To remove a stop : click right"
-            MsgBox(madString, 0&, "Select /Unselect a stop")
+            message = ""
+            message = message + vbCrLf + "To set a stop : click left"
+            message = message + vbCrLf + "To remove a stop : click right"
+            MsgBox(message, 0&, "Select /Unselect a stop")
         End If
     End Sub
 #End Region
 
 #Region "MIXING STOPS FROM DIFFERENT SAMPLE-SET"
     Private Sub help_MixingStopsFromDifferentSamplesets_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuMixingStopsFromDifferentSamplesets.Click
-        Dim madString As String
+        Dim message As String
         If French = True Then
-            madString = ""
-            madString = madString + vbCrLf + "Pour mélanger 2 ou plusieurs sample-sets vous devez créer un nouveau fichier Pat."
-            madString = madString + vbCrLf + "Ce fichier Pat réunit en un seul fichier les fichiers Pat des sample-sets requis."
-            madString = madString + vbCrLf + "Cela se fait facilement avec le bloc-note (notepad) et de simples opérations copier/coller."
-            madString = madString + vbCrLf + "Il faudra ensuite changer le numéro de certaines sections [Required] et [Rank], car deux sections ne doivent pas avoir le meme nom."
-            madString = madString + vbCrLf + "L'ordre des sections n'a aucune importance."
-            madString = madString + vbCrLf + "Si les orgues mixés ne sont pas au même diapason, vous devrez utiliser/ajouter/modifier les parametres Pitch36 et Pitch96."
-            madString = madString + vbCrLf + "Sinon, l'ajout ou la modification des paramètres de Pich n'est pas nécéssaire."
-            madString = madString + vbCrLf + "De même, pour équilibrer les niveaux, utilisez si besoin volume36/volume96 (unité= déciBel)."
-            MsgBox(madString, 0&, "COMBINER DES JEUX DE DIFFERENTS SAMPLE-SETS")
+            message = ""
+            message = message + vbCrLf + "Pour mélanger 2 ou plusieurs sample-sets vous devez créer un nouveau fichier Pat."
+            message = message + vbCrLf + "Ce fichier Pat réunit en un seul fichier les fichiers Pat des sample-sets requis."
+            message = message + vbCrLf + "Cela se fait facilement avec le bloc-note (notepad) et de simples opérations copier/coller."
+            message = message + vbCrLf + "Il faudra ensuite changer le numéro de certaines sections [Required] et [Rank], car deux sections ne doivent pas avoir le meme nom."
+            message = message + vbCrLf + "L'ordre des sections n'a aucune importance."
+            message = message + vbCrLf + "Si les orgues mixés ne sont pas au même diapason, vous devrez utiliser/ajouter/modifier les parametres Pitch36 et Pitch96."
+            message = message + vbCrLf + "Sinon, l'ajout ou la modification des paramètres de Pich n'est pas nécéssaire."
+            message = message + vbCrLf + "De même, pour équilibrer les niveaux, utilisez si besoin volume36/volume96 (unité= déciBel)."
+            MsgBox(message, 0&, "COMBINER DES JEUX DE DIFFERENTS SAMPLE-SETS")
         Else
-            madString = ""
-            madString = madString + vbCrLf + "To mix stops from several different sample-sets, you must create a new Pat file."
-            madString = madString + vbCrLf + "This Pat file merges in a new files the pat files of the required sample-sets. "
-            madString = madString + vbCrLf + "This is done easily with a text editor (notepad), only using Copy and Paste."
-            madString = madString + vbCrLf + "Then you will have to change the number of some [Required] and [Rank] sections, because no sections can share the same name."
-            madString = madString + vbCrLf + "The order of the sections is not important."
-            madString = madString + vbCrLf + "If the mixed stops are not tuned at the same pitch, use/add/edit the Pitch36 & Pitch96 parameters."
-            madString = madString + vbCrLf + "Otherwise adding/editing Pitch parameters is not required."
-            madString = madString + vbCrLf + "To balance amplitude levek, use volume36/volume96 (unit= deciBel.)"
-            MsgBox(madString, 0&, "MIXING STOPS FROM DIFFERENT SAMPLE-SETS")
+            message = ""
+            message = message + vbCrLf + "To mix stops from several different sample-sets, you must create a new Pat file."
+            message = message + vbCrLf + "This Pat file merges in a new files the pat files of the required sample-sets. "
+            message = message + vbCrLf + "This is done easily with a text editor (notepad), only using Copy and Paste."
+            message = message + vbCrLf + "Then you will have to change the number of some [Required] and [Rank] sections, because no sections can share the same name."
+            message = message + vbCrLf + "The order of the sections is not important."
+            message = message + vbCrLf + "If the mixed stops are not tuned at the same pitch, use/add/edit the Pitch36 & Pitch96 parameters."
+            message = message + vbCrLf + "Otherwise adding/editing Pitch parameters is not required."
+            message = message + vbCrLf + "To balance amplitude levek, use volume36/volume96 (unit= deciBel.)"
+            MsgBox(message, 0&, "MIXING STOPS FROM DIFFERENT SAMPLE-SETS")
         End If
     End Sub
 #End Region
 
 #Region "SHORT,MEDIUM, NORMAL RELEASE"
     Private Sub help_ShortMediumNormalRelease(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuShortMediumNormalRelease.Click
-        Dim madString As String
+        Dim message As String
         If French = True Then
-            madString = ""
-            madString = madString + "L'attaque, la boucle infinie et le release (relachement) d'une note peuvent être contenus dans un seul fichier."
-            madString = madString + vbCrLf + "Mais le release normal peut être écrit dans un fichier séparé, un sample-set peut aussi être multi-release."
-            madString = madString + vbCrLf + "Chaque jeu peut donc avoir un ou plusieurs dossiers pour stocker les releases de ses notes ."
-            madString = madString + vbCrLf + "On peut avoir ainsi des releases courts pour des notes courtes, des releases moyens pour des notes de durée moyenne"
-            madString = madString + vbCrLf + "Ces informations doivent être écrites dans le fichier PAT décrivant le sample-set."
-            madString = madString + vbCrLf + "Si on utilise le short et/ou medium release, il faut aussi indiquer en ms la durée maximum des notes."
-            madString = madString + vbCrLf + "Les 3 boites à cocher sont en lecture seule, mais les durées short et medium sont changeables dans Fenverex."
-            MsgBox(madString, 0&, "SHORT, MEDIUM, NORMAL RELEASE")
+            message = ""
+            message = message + "L'attaque, la boucle infinie et le release (relachement) d'une note peuvent être contenus dans un seul fichier."
+            message = message + vbCrLf + "Mais le release normal peut être écrit dans un fichier séparé, un sample-set peut aussi être multi-release."
+            message = message + vbCrLf + "Chaque jeu peut donc avoir un ou plusieurs dossiers pour stocker les releases de ses notes ."
+            message = message + vbCrLf + "On peut avoir ainsi des releases courts pour des notes courtes, des releases moyens pour des notes de durée moyenne"
+            message = message + vbCrLf + "Ces informations doivent être écrites dans le fichier PAT décrivant le sample-set."
+            message = message + vbCrLf + "Si on utilise le short et/ou medium release, il faut aussi indiquer en ms la durée maximum des notes."
+            message = message + vbCrLf + "Les 3 boites à cocher sont en lecture seule, mais les durées short et medium sont changeables dans Fenverex."
+            MsgBox(message, 0&, "SHORT, MEDIUM, NORMAL RELEASE")
         Else
-            madString = ""
-            madString = madString + "The attack, infinite loop and release of a note can be saved in a single udio file."
-            madString = madString + vbCrLf + "But normal release can be written in a separate file, a sample-set may be also multi-release."
-            madString = madString + vbCrLf + "So each stop may have several release folders :"
-            madString = madString + vbCrLf + "a folder for short notes, a folder for medium duration notes, a folder for normal release"
-            madString = madString + vbCrLf + "Such folders must be indicated in the PAT file describing the sample-set"
-            madString = madString + vbCrLf + "Select some couplers, but only couplers relative to the manuals you have activated."
-            madString = madString + vbCrLf + "When short and/or medium release are used, you must give the maximum durations of the notes, in ms.."
-            madString = madString + vbCrLf + "The 3 check-boxes are read only, but the durations can be edited in Fenverex."
-            MsgBox(madString, 0&, "SHORT, MEDIUM, NORMAL RELEASE")
+            message = ""
+            message = message + "The attack, infinite loop and release of a note can be saved in a single udio file."
+            message = message + vbCrLf + "But normal release can be written in a separate file, a sample-set may be also multi-release."
+            message = message + vbCrLf + "So each stop may have several release folders :"
+            message = message + vbCrLf + "a folder for short notes, a folder for medium duration notes, a folder for normal release"
+            message = message + vbCrLf + "Such folders must be indicated in the PAT file describing the sample-set"
+            message = message + vbCrLf + "Select some couplers, but only couplers relative to the manuals you have activated."
+            message = message + vbCrLf + "When short and/or medium release are used, you must give the maximum durations of the notes, in ms.."
+            message = message + vbCrLf + "The 3 check-boxes are read only, but the durations can be edited in Fenverex."
+            MsgBox(message, 0&, "SHORT, MEDIUM, NORMAL RELEASE")
         End If
     End Sub
 #End Region
 
 #Region "NOISES"
     Private Sub help_Noises(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuNoises.Click
-        Dim madString As String
+        Dim message As String
         If French = True Then
-            madString = ""
-            madString += "Il est possible d'ajouter à vos orgues trois types de bruitages : bruit des notes, des tirants, de la soufflerie."
-            madString += vbCrLf + "Ces bruits utilisent les bruits de l'orgue Ste-Anne Moseley."
-            madString += vbCrLf + "Vous pouvez utiliser les bruits d'un autre orgue en modifiant manuellement les sections <Rank> 91, 92 ou 93."
-            MsgBox(madString, 0&, "NOISES (bruitages)")
+            message = ""
+            message += "Il est possible d'ajouter à vos orgues trois types de bruitages : bruit des notes, des tirants, de la soufflerie."
+            message += vbCrLf + "Ces bruits utilisent les bruits de l'orgue Ste-Anne Moseley."
+            message += vbCrLf + "Vous pouvez utiliser les bruits d'un autre orgue en modifiant manuellement les sections <Rank> 91, 92 ou 93."
+            MsgBox(message, 0&, "NOISES (bruitages)")
         Else
-            madString = ""
-            madString += "It is possible to add some noises to yours organs : key-action, stop-action and blower noise."
-            madString += vbCrLf + "These noises are Ste-Anne Moseley's noises."
-            madString += vbCrLf + "You can use noises from an other organ by editing manually the sections <Rank> 91, 92 or 93."
-            MsgBox(madString, 0&, "NOISES")
+            message = ""
+            message += "It is possible to add some noises to yours organs : key-action, stop-action and blower noise."
+            message += vbCrLf + "These noises are Ste-Anne Moseley's noises."
+            message += vbCrLf + "You can use noises from an other organ by editing manually the sections <Rank> 91, 92 or 93."
+            MsgBox(message, 0&, "NOISES")
         End If
     End Sub
 #End Region
 
 #Region "TREMULANTS"
     Private Sub help_Tremulants(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuTremulants.Click
-        Dim madString As String
+        Dim message As String
         If French = True Then
-            madString = ""
-            madString += "Un tremulant peu être mis/enlevé sur chaque jeu individuellementen choisissant un type de tremulant ou ""no tremulant""."
-            madString += vbCrLf + "Ces tremulants utilisent les fichiers wav de l'orgue Ste-Anne Moseley."
-            madString += vbCrLf + "Vous pouvez aussi mettre ou enlever le tremulant sur tout un clavier avec le menu ""Options""."
-            MsgBox(madString, 0&, "TREMULANTS")
+            message = ""
+            message += "Un tremulant peu être mis/enlevé sur chaque jeu individuellementen choisissant un type de tremulant ou ""no tremulant""."
+            message += vbCrLf + "Ces tremulants utilisent les fichiers wav de l'orgue Ste-Anne Moseley."
+            message += vbCrLf + "Vous pouvez aussi mettre ou enlever le tremulant sur tout un clavier avec le menu ""Options""."
+            MsgBox(message, 0&, "TREMULANTS")
         Else
-            madString = ""
-            madString += "A tremulant can be set/remove on each stop individually by selecting the tremulant type or ""no tremulant""."
-            madString += vbCrLf + "These tremulants use Ste-Anne Moseley's wav files."
-            madString += vbCrLf + "You can also set/remove the tremulant to all the stops of a manual with the menu ""Options""."
-            MsgBox(madString, 0&, "TREMULANTS")
+            message = ""
+            message += "A tremulant can be set/remove on each stop individually by selecting the tremulant type or ""no tremulant""."
+            message += vbCrLf + "These tremulants use Ste-Anne Moseley's wav files."
+            message += vbCrLf + "You can also set/remove the tremulant to all the stops of a manual with the menu ""Options""."
+            MsgBox(message, 0&, "TREMULANTS")
 
         End If
     End Sub
@@ -273,12 +273,8 @@ Partial Public Class FormMain
     ''' also set Grid and LabelGrid itself.
     ''' </summary>
     Private Sub TrackBarGrid_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarGrid.Scroll
-        Dim mygrid As Short
-
-        ' The slider value is narrowed to Short, and the label shows the square grid. For example,
-        ' 8 gives "8 x 8".
-        mygrid = TrackBarGrid.Value
-        Grid = mygrid
+        ' The label shows the square grid. For example, 8 gives "8 x 8".
+        Grid = TrackBarGrid.Value
         Me.LabelGrid.Text = Grid.ToString & " x " & Grid.ToString
     End Sub
 
@@ -390,32 +386,31 @@ Partial Public Class FormMain
     ''' </summary>
     Private Sub RadioButtonTremFlute8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonTremFlute8.CheckedChanged
         stopRank(activeManual, activeRank).tremulantModel = 1
-        ' The stop takes the tremulant ID of its manual, narrowed to Short. The label shows that
-        ' ID.
-        stopRank(activeManual, activeRank).tremulantID = CShort(manual(activeManual).tremID)
+        ' The stop takes the tremulant ID of its manual. The label shows that ID.
+        stopRank(activeManual, activeRank).tremulantID = manual(activeManual).tremID
         LabelTremulant.Text = manual(activeManual).tremID.ToString
     End Sub
 
     Private Sub RadioButtonTremGambe8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonTremGambe8.CheckedChanged
         stopRank(activeManual, activeRank).tremulantModel = 2
-        stopRank(activeManual, activeRank).tremulantID = CShort(manual(activeManual).tremID)
+        stopRank(activeManual, activeRank).tremulantID = manual(activeManual).tremID
         LabelTremulant.Text = manual(activeManual).tremID.ToString
     End Sub
 
     Private Sub RadioButtonTremTrumpet8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonTremTrumpet8.CheckedChanged
         stopRank(activeManual, activeRank).tremulantModel = 3
-        stopRank(activeManual, activeRank).tremulantID = CShort(manual(activeManual).tremID)
+        stopRank(activeManual, activeRank).tremulantID = manual(activeManual).tremID
         LabelTremulant.Text = manual(activeManual).tremID.ToString
     End Sub
 
     Private Sub RadioButtonTremSalicet4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonTremSalicet4.CheckedChanged
         stopRank(activeManual, activeRank).tremulantModel = 4
-        stopRank(activeManual, activeRank).tremulantID = CShort(manual(activeManual).tremID)
+        stopRank(activeManual, activeRank).tremulantID = manual(activeManual).tremID
         LabelTremulant.Text = manual(activeManual).tremID.ToString
     End Sub
     Private Sub RadioButtonTremPiccolo2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonTremPiccolo2.CheckedChanged
         stopRank(activeManual, activeRank).tremulantModel = 5
-        stopRank(activeManual, activeRank).tremulantID = CShort(manual(activeManual).tremID)
+        stopRank(activeManual, activeRank).tremulantID = manual(activeManual).tremID
         LabelTremulant.Text = manual(activeManual).tremID.ToString
     End Sub
 
@@ -446,7 +441,7 @@ Partial Public Class FormMain
         For r = 0 To nbr_Of_Ranks - 1
             ' The manual's ID is written in both states. Unchecking leaves a non-zero ID with
             ' model 0, unlike the no-tremulant button, which also zeroes the ID.
-            stopRank(Swell, r).tremulantID = CShort(manual(Swell).tremID)
+            stopRank(Swell, r).tremulantID = manual(Swell).tremID
             stopRank(Swell, r).tremulantModel = associateTremulant
         Next r
     End Sub
@@ -464,7 +459,7 @@ Partial Public Class FormMain
             associateTremulant = 0
         End If
         For r = 0 To nbr_Of_Ranks - 1
-            stopRank(Positive, r).tremulantID = CShort(manual(Positive).tremID)
+            stopRank(Positive, r).tremulantID = manual(Positive).tremID
             stopRank(Positive, r).tremulantModel = associateTremulant
         Next r
 

@@ -18,12 +18,9 @@ Partial Public Class FormMain
         Dim defaultValue As Object
         Dim valueFromIni As Object
         Dim cod_File As String
-        Dim index As Integer
-        Dim x As Int32
-        Dim y As Int32
         cod_File = String.Empty
         Dim RichTextBoxFileType As System.Windows.Forms.RichTextBoxStreamType = RichTextBoxStreamType.PlainText ' load plain text file
-        Dim voiceIsActived As String
+        Dim manualIsActived As String
         Dim nbr_of_divisionals As Integer
 
         OpenFileDialog1.InitialDirectory = Application.StartupPath & "\COD files"
@@ -63,10 +60,10 @@ Partial Public Class FormMain
             ' "_Actived" and "_Divisionals" keys unreadable.
             keyName = manual(j).name & "_Actived"
             defaultValue = "N"
-            voiceIsActived = read_ini(cod_File, section, keyName, defaultValue).ToString
+            manualIsActived = read_ini(cod_File, section, keyName, defaultValue).ToString
             ' Only "Y" in either case activates the manual; a missing key or any other text leaves
             ' it inactive.
-            If voiceIsActived.ToUpper = "Y" Then
+            If manualIsActived.ToUpper = "Y" Then
                 manual(j).is_Actived = True
             Else
                 manual(j).is_Actived = False
@@ -327,46 +324,45 @@ Partial Public Class FormMain
             ' read the samplesets
             '
             For i = 0 To nbr_Of_Ranks - 1
-                index = i
                 ' Two-digit rank index, e.g. rank 7 reads section "RANK_07".
                 section = "RANK_" & Format(i, "00")
                 keyName = "sampleSet"
                 defaultValue = ""
-                Rank(index).sampleSet = read_ini(cod_File, section, keyName, defaultValue)
+                Rank(i).sampleSet = read_ini(cod_File, section, keyName, defaultValue)
                 keyName = "sampleFolder"
                 defaultValue = ""
-                Rank(index).rankFolder = read_ini(cod_File, section, keyName, defaultValue)
+                Rank(i).rankFolder = read_ini(cod_File, section, keyName, defaultValue)
                 keyName = "rankNumber"
                 defaultValue = ""
-                Rank(index).rankNumber = read_ini(cod_File, section, keyName, defaultValue)
+                Rank(i).rankNumber = read_ini(cod_File, section, keyName, defaultValue)
                 keyName = "rankName"
                 defaultValue = ""
-                Rank(index).rankName = read_ini(cod_File, section, keyName, defaultValue)
+                Rank(i).rankName = read_ini(cod_File, section, keyName, defaultValue)
                 keyName = "releaseFolder"
                 defaultValue = ""
-                Rank(index).NormalReleaseFolder = read_ini(cod_File, section, keyName, defaultValue)
+                Rank(i).NormalReleaseFolder = read_ini(cod_File, section, keyName, defaultValue)
                 ' The separate-release flags are only set to "Y" when a folder is given; they are
                 ' never cleared here.
-                If Rank(index).NormalReleaseFolder <> "" Then Rank(index).withSeparateNormalRelease = "Y"
+                If Rank(i).NormalReleaseFolder <> "" Then Rank(i).withSeparateNormalRelease = "Y"
 
                 keyName = "mediumReleaseFolder"
                 ' defaultValue is still "" from the release folder key, so a missing key means no
                 ' medium release.
-                Rank(index).mediumReleaseFolder = read_ini(cod_File, section, keyName, defaultValue)
-                If Rank(index).mediumReleaseFolder <> "" Then
-                    Rank(index).withSeparateMediumRelease = "Y"
+                Rank(i).mediumReleaseFolder = read_ini(cod_File, section, keyName, defaultValue)
+                If Rank(i).mediumReleaseFolder <> "" Then
+                    Rank(i).withSeparateMediumRelease = "Y"
                     keyName = "mediumDuration"
                     ' The duration is read only when a medium release folder exists.
-                    Rank(index).mediumDuration = read_ini(cod_File, section, keyName, defaultValue)
+                    Rank(i).mediumDuration = read_ini(cod_File, section, keyName, defaultValue)
                 End If
 
                 keyName = "shortReleaseFolder"
-                Rank(index).shortReleaseFolder = read_ini(cod_File, section, keyName, defaultValue)
-                If Rank(index).shortReleaseFolder <> "" Then
-                    Rank(index).withSeparateShortRelease = "Y"
+                Rank(i).shortReleaseFolder = read_ini(cod_File, section, keyName, defaultValue)
+                If Rank(i).shortReleaseFolder <> "" Then
+                    Rank(i).withSeparateShortRelease = "Y"
                     keyName = "shortDuration"
                     ' The duration is read only when a short release folder exists.
-                    Rank(index).shortDuration = read_ini(cod_File, section, keyName, defaultValue)
+                    Rank(i).shortDuration = read_ini(cod_File, section, keyName, defaultValue)
                 End If
             Next
             ' load the stops
@@ -376,8 +372,6 @@ Partial Public Class FormMain
                 ' The stop loop runs to nbr_Of_Ranks inclusive, one index further than the rank
                 ' loop above, so each manual reads nbr_Of_Ranks + 1 stop sections.
                 For i = 0 To nbr_Of_Ranks
-                    x = j
-                    y = i
                     ' The manual index takes one digit and the rank index two, e.g. manual 1, rank
                     ' 5 gives section "STOP_105".
                     section = "STOP_" & Format(j, "0") & Format(i, "00")
@@ -387,47 +381,47 @@ Partial Public Class FormMain
                     ' totalStopsCount and marks its manual as having stops.
                     valueFromIni = read_ini(cod_File, section, keyName, defaultValue).ToString.ToUpper
                     If valueFromIni = "Y" Then
-                        stopRank(x, y).boxChecked = True
+                        stopRank(j, i).boxChecked = True
                         manual(j).Has_Stops = True
                         totalStopsCount += 1
                     Else
-                        stopRank(x, y).boxChecked = False
+                        stopRank(j, i).boxChecked = False
                     End If
                     keyName = "isStereo"
                     ' defaultValue is still "N", and this value is not upper-cased, so only an
                     ' uppercase "Y" makes the stop stereo.
                     valueFromIni = read_ini(cod_File, section, keyName, defaultValue)
                     If valueFromIni = "Y" Then
-                        stopRank(x, y).isStereo = True
+                        stopRank(j, i).isStereo = True
                     Else
-                        stopRank(x, y).isStereo = False
+                        stopRank(j, i).isStereo = False
                     End If
                     keyName = "pipesLayout"
                     defaultValue = 1
-                    stopRank(x, y).pipesLayout = read_ini(cod_File, section, keyName, defaultValue)
+                    stopRank(j, i).pipesLayout = read_ini(cod_File, section, keyName, defaultValue)
                     keyName = "displayedname"
                     ' A stop without its own name shows the name of rank i.
                     defaultValue = Rank(i).rankName
-                    stopRank(x, y).displayedName = read_ini(cod_File, section, keyName, defaultValue)
+                    stopRank(j, i).displayedName = read_ini(cod_File, section, keyName, defaultValue)
                     keyName = "volume36"
                     defaultValue = 0
-                    stopRank(x, y).volume36 = read_ini(cod_File, section, keyName, defaultValue)
+                    stopRank(j, i).volume36 = read_ini(cod_File, section, keyName, defaultValue)
                     keyName = "volume96"
                     defaultValue = 0
-                    stopRank(x, y).volume96 = read_ini(cod_File, section, keyName, defaultValue)
+                    stopRank(j, i).volume96 = read_ini(cod_File, section, keyName, defaultValue)
                     keyName = "pitch36"
                     defaultValue = 0
-                    stopRank(x, y).pitch36 = read_ini(cod_File, section, keyName, defaultValue)
+                    stopRank(j, i).pitch36 = read_ini(cod_File, section, keyName, defaultValue)
                     keyName = "pitch96"
                     defaultValue = 0
-                    stopRank(x, y).pitch96 = read_ini(cod_File, section, keyName, defaultValue)
+                    stopRank(j, i).pitch96 = read_ini(cod_File, section, keyName, defaultValue)
                     keyName = "transpo"
                     defaultValue = 0
-                    stopRank(x, y).transpo = read_ini(cod_File, section, keyName, defaultValue)
+                    stopRank(j, i).transpo = read_ini(cod_File, section, keyName, defaultValue)
                     keyName = "enclosure"
                     defaultValue = ""
                     ' Val turns the empty default or any non-numeric text into enclosure 0.
-                    stopRank(x, y).enclosure = Val(read_ini(cod_File, section, keyName, defaultValue))
+                    stopRank(j, i).enclosure = Val(read_ini(cod_File, section, keyName, defaultValue))
                     keyName = "swellBoxModel"
                     defaultValue = 0
                     stopRank(j, i).swellBoxModel = Val(read_ini(cod_File, section, keyName, defaultValue))

@@ -167,9 +167,6 @@ Partial Public Class FormMain
     Private Sub write_custom_display_control_ID_2(ByVal idx As Integer)
         ' idx must be a valid index into structures.customButton; it picks the images, sizes,
         ' colour and text box used below.
-        Dim n As Integer
-        n = idx
-
         ' Writes one customdisplaycontrolstyle element with no ObjectList wrapper, so it only fits
         ' inside a list opened and closed around this call.
         FormODF.RTB.Text += vbLf & "<customdisplaycontrolstyle>"
@@ -183,14 +180,14 @@ Partial Public Class FormMain
         FormODF.RTB.Text += vbLf & "<ClickableAreaPosPixelsRelativeToTopLeftOfControl_TopY>0</ClickableAreaPosPixelsRelativeToTopLeftOfControl_TopY>"
         ' The clickable area runs from 0,0 to the button's w and h, covering the whole button
         ' image.
-        FormODF.RTB.Text += vbLf & "<ClickableAreaPosPixelsRelativeToTopLeftOfControl_RightX>" & structures.customButton(n).w & "</ClickableAreaPosPixelsRelativeToTopLeftOfControl_RightX>"
-        FormODF.RTB.Text += vbLf & "<ClickableAreaPosPixelsRelativeToTopLeftOfControl_Bottom>" & structures.customButton(n).h & "</ClickableAreaPosPixelsRelativeToTopLeftOfControl_Bottom>"
-        FormODF.RTB.Text += vbLf & "<Image_TransparencyMaskFilename>HauptwerkStandardImages/" & structures.customButton(n).imgMask & "</Image_TransparencyMaskFilename>"
+        FormODF.RTB.Text += vbLf & "<ClickableAreaPosPixelsRelativeToTopLeftOfControl_RightX>" & structures.customButton(idx).w & "</ClickableAreaPosPixelsRelativeToTopLeftOfControl_RightX>"
+        FormODF.RTB.Text += vbLf & "<ClickableAreaPosPixelsRelativeToTopLeftOfControl_Bottom>" & structures.customButton(idx).h & "</ClickableAreaPosPixelsRelativeToTopLeftOfControl_Bottom>"
+        FormODF.RTB.Text += vbLf & "<Image_TransparencyMaskFilename>HauptwerkStandardImages/" & structures.customButton(idx).imgMask & "</Image_TransparencyMaskFilename>"
         ' Only two stages are used: stage 00 is the off image and stage 01 the on image; stages 02
         ' to 15 are written empty.
         FormODF.RTB.Text += vbLf & "<Image_NumberOfStages>2</Image_NumberOfStages>"
-        FormODF.RTB.Text += vbLf & "<Image_Stage00_ImageFilename>HauptwerkStandardImages/" & structures.customButton(n).imgOff & "</Image_Stage00_ImageFilename>"
-        FormODF.RTB.Text += vbLf & "<Image_Stage01_ImageFilename>HauptwerkStandardImages/" & structures.customButton(n).imgOn & "</Image_Stage01_ImageFilename>"
+        FormODF.RTB.Text += vbLf & "<Image_Stage00_ImageFilename>HauptwerkStandardImages/" & structures.customButton(idx).imgOff & "</Image_Stage00_ImageFilename>"
+        FormODF.RTB.Text += vbLf & "<Image_Stage01_ImageFilename>HauptwerkStandardImages/" & structures.customButton(idx).imgOn & "</Image_Stage01_ImageFilename>"
         FormODF.RTB.Text += vbLf & "<Image_Stage02_ImageFilename></Image_Stage02_ImageFilename>"
         FormODF.RTB.Text += vbLf & "<Image_Stage03_ImageFilename></Image_Stage03_ImageFilename>"
         FormODF.RTB.Text += vbLf & "<Image_Stage04_ImageFilename></Image_Stage04_ImageFilename>"
@@ -209,17 +206,17 @@ Partial Public Class FormMain
         FormODF.RTB.Text += vbLf & "<Text_Font_FaceName>Verdana</Text_Font_FaceName>"
         ' Font size, colour and the text bounding box all come from the chosen button, so text
         ' placement follows its image.
-        FormODF.RTB.Text += vbLf & "<Text_Font_HeightPixels>" & structures.customButton(n).txtSize & "</Text_Font_HeightPixels>"
+        FormODF.RTB.Text += vbLf & "<Text_Font_HeightPixels>" & structures.customButton(idx).txtSize & "</Text_Font_HeightPixels>"
         FormODF.RTB.Text += vbLf & "<Text_Font_WeightCode>2</Text_Font_WeightCode>"
         FormODF.RTB.Text += vbLf & "<Text_Font_IsItalic>N</Text_Font_IsItalic>"
         FormODF.RTB.Text += vbLf & "<Text_Font_IsUnderlined>N</Text_Font_IsUnderlined>"
-        FormODF.RTB.Text += vbLf & "<Text_RGBColour_Red>" & structures.customButton(n).r & "</Text_RGBColour_Red>"
-        FormODF.RTB.Text += vbLf & "<Text_RGBColour_Green>" & structures.customButton(n).g & "</Text_RGBColour_Green>"
-        FormODF.RTB.Text += vbLf & "<Text_RGBColour_Blue>" & structures.customButton(n).b & "</Text_RGBColour_Blue>"
-        FormODF.RTB.Text += vbLf & "<Text_BoundingBoxPosPixelsRelToTopLeftOfImage_LeftX>" & structures.customButton(n).txtLeft & "</Text_BoundingBoxPosPixelsRelToTopLeftOfImage_LeftX>"
-        FormODF.RTB.Text += vbLf & "<Text_BoundingBoxPosPixelsRelToTopLeftOfImage_TopY>" & structures.customButton(n).TxtTop & "</Text_BoundingBoxPosPixelsRelToTopLeftOfImage_TopY>"
-        FormODF.RTB.Text += vbLf & "<Text_BoundingBoxPosPixelsRelToTopLeftOfImage_RightX>" & structures.customButton(n).TxtRight & "</Text_BoundingBoxPosPixelsRelToTopLeftOfImage_RightX>"
-        FormODF.RTB.Text += vbLf & "<Text_BoundingBoxPosPixelsRelToTopLeftOfImage_Bottom>" & structures.customButton(n).TxtBottom & "</Text_BoundingBoxPosPixelsRelToTopLeftOfImage_Bottom>"
+        FormODF.RTB.Text += vbLf & "<Text_RGBColour_Red>" & structures.customButton(idx).r & "</Text_RGBColour_Red>"
+        FormODF.RTB.Text += vbLf & "<Text_RGBColour_Green>" & structures.customButton(idx).g & "</Text_RGBColour_Green>"
+        FormODF.RTB.Text += vbLf & "<Text_RGBColour_Blue>" & structures.customButton(idx).b & "</Text_RGBColour_Blue>"
+        FormODF.RTB.Text += vbLf & "<Text_BoundingBoxPosPixelsRelToTopLeftOfImage_LeftX>" & structures.customButton(idx).txtLeft & "</Text_BoundingBoxPosPixelsRelToTopLeftOfImage_LeftX>"
+        FormODF.RTB.Text += vbLf & "<Text_BoundingBoxPosPixelsRelToTopLeftOfImage_TopY>" & structures.customButton(idx).TxtTop & "</Text_BoundingBoxPosPixelsRelToTopLeftOfImage_TopY>"
+        FormODF.RTB.Text += vbLf & "<Text_BoundingBoxPosPixelsRelToTopLeftOfImage_RightX>" & structures.customButton(idx).TxtRight & "</Text_BoundingBoxPosPixelsRelToTopLeftOfImage_RightX>"
+        FormODF.RTB.Text += vbLf & "<Text_BoundingBoxPosPixelsRelToTopLeftOfImage_Bottom>" & structures.customButton(idx).TxtBottom & "</Text_BoundingBoxPosPixelsRelToTopLeftOfImage_Bottom>"
         FormODF.RTB.Text += vbLf & "</customdisplaycontrolstyle>"
         ' This element ends with a single vbCrLf, unlike the double pair after whole sections.
         FormODF.RTB.Text += vbCrLf

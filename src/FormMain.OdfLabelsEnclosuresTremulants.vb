@@ -168,10 +168,7 @@ Partial Public Class FormMain
 
     ' ---------------------------------------------------
 
-    Private Sub write_enclosure(ByVal idxm)
-
-        Dim idx As Integer
-        idx = idxm
+    Private Sub write_enclosure(ByVal idx As Integer)
 
         ' When either forced coordinate is above zero, both replace the computed position, so
         ' forcedX 120 with forcedY 0 places the box at (120, 0). The overwrite stays in
@@ -186,10 +183,10 @@ Partial Public Class FormMain
         FormODF.RTB.Text &= vbLf & "<enclosure>"
 
         ' General
-        FormODF.RTB.Text += vbLf & "<EnclosureCode>" & swBoxID(idxm) & "</EnclosureCode>"
+        FormODF.RTB.Text += vbLf & "<EnclosureCode>" & swBoxID(idx) & "</EnclosureCode>"
         ' The name comes from the raw index, so index 2 gives "Exp.2" and the first manual gives
         ' "Exp.0".
-        FormODF.RTB.Text += vbLf & "<Name>" & "Exp." & idxm & "</Name>"
+        FormODF.RTB.Text += vbLf & "<Name>" & "Exp." & idx & "</Name>"
         FormODF.RTB.Text += vbLf & "<EnableShutterInertiaModel>Y</EnableShutterInertiaModel>"
         FormODF.RTB.Text += vbLf & "<WindModel_Enable>Y</WindModel_Enable>"
         FormODF.RTB.Text += vbLf & "<WindModel_BoxPressureRisePctAtMaxLoadWhenClosed>2</WindModel_BoxPressureRisePctAtMaxLoadWhenClosed>"
@@ -221,10 +218,7 @@ Partial Public Class FormMain
 
     ' ---------------------------------------------------
 
-    Private Sub write_tremulant(ByVal idxm)
-
-        Dim idx As Integer
-        idx = idxm
+    Private Sub write_tremulant(ByVal idx As Integer)
 
         ' Same override rule as the enclosure: either forced coordinate above zero copies both,
         ' and tremulant(idx) keeps the forced values afterwards.
@@ -237,17 +231,12 @@ Partial Public Class FormMain
 
         ' General
 
-        Dim k As Integer
-        ' k and idx hold the same manual index; k is used for manual() and idxm for tremulant()
-        ' and the name.
-        k = idxm
-
         FormODF.RTB.Text &= vbLf & "--"
         FormODF.RTB.Text &= vbLf & "<tremulant>"
 
-        FormODF.RTB.Text += vbLf & "<TremulantCode>" & manual(k).tremID & "</TremulantCode>"
+        FormODF.RTB.Text += vbLf & "<TremulantCode>" & manual(idx).tremID & "</TremulantCode>"
         ' Numbering follows the manual index, so the first manual gives "Tremulant 0".
-        FormODF.RTB.Text += vbLf & "<Name>" & "Tremulant " & idxm & "</Name>"
+        FormODF.RTB.Text += vbLf & "<Name>" & "Tremulant " & idx & "</Name>"
         FormODF.RTB.Text += vbLf & "<DisplayName>TREMULANT</DisplayName>"
         FormODF.RTB.Text += vbLf & "<DefaultToEngaged>N</DefaultToEngaged>"
         FormODF.RTB.Text += vbLf & "<SwitchIsLatching>Y</SwitchIsLatching>"
@@ -257,7 +246,7 @@ Partial Public Class FormMain
         FormODF.RTB.Text += vbLf & "<TremulantCodeFromWhichToCopyState></TremulantCodeFromWhichToCopyState>"
 
         ' Cannot have a 0 Freq value in Hauptwerk
-        FormODF.RTB.Text += vbLf & "<FrequencyHz>" & manual(k).tremulantFreq & "</FrequencyHz>"
+        FormODF.RTB.Text += vbLf & "<FrequencyHz>" & manual(idx).tremulantFreq & "</FrequencyHz>"
         ' The frequency is written as stored; nothing in this method keeps it above zero, so
         ' tremulantFreq must already be set by the caller's data.
         FormODF.RTB.Text += vbLf & "<MaxFrequencyRandomisationPct>15</MaxFrequencyRandomisationPct>"
@@ -272,9 +261,9 @@ Partial Public Class FormMain
         ' GUI
         FormODF.RTB.Text += vbLf & "<CustomDisplay1_DisplayPageID>1</CustomDisplay1_DisplayPageID>"
         FormODF.RTB.Text += vbLf & "<CustomDisplay1_Text>TREMULANT</CustomDisplay1_Text>"
-        FormODF.RTB.Text += vbLf & "<CustomDisplay1_ControlStyleID>" & tremulant(idxm).controlStyleID & "</CustomDisplay1_ControlStyleID>"
-        FormODF.RTB.Text += vbLf & "<CustomDisplay1_PosPixels_X>" & tremulant(idxm).x & "</CustomDisplay1_PosPixels_X>"
-        FormODF.RTB.Text += vbLf & "<CustomDisplay1_PosPixels_Y>" & tremulant(idxm).y & "</CustomDisplay1_PosPixels_Y>"
+        FormODF.RTB.Text += vbLf & "<CustomDisplay1_ControlStyleID>" & tremulant(idx).controlStyleID & "</CustomDisplay1_ControlStyleID>"
+        FormODF.RTB.Text += vbLf & "<CustomDisplay1_PosPixels_X>" & tremulant(idx).x & "</CustomDisplay1_PosPixels_X>"
+        FormODF.RTB.Text += vbLf & "<CustomDisplay1_PosPixels_Y>" & tremulant(idx).y & "</CustomDisplay1_PosPixels_Y>"
         FormODF.RTB.Text += vbLf & "<CustomDisplay2_DisplayPageID></CustomDisplay2_DisplayPageID>"
         FormODF.RTB.Text += vbLf & "<CustomDisplay2_Text></CustomDisplay2_Text>"
         FormODF.RTB.Text += vbLf & "<CustomDisplay2_ControlStyleID></CustomDisplay2_ControlStyleID>"

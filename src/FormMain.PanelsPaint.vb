@@ -10,9 +10,9 @@ Partial Public Class FormMain
     ''' </summary>
     Private Sub PanelConsole_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PanelConsole.Paint
 
-        ' {1250} PIPE ORGAN CONSOLE MANUALS AND PEDAL DEFINITION
+        ' PIPE ORGAN CONSOLE MANUALS AND PEDAL DEFINITION
 
-        ' {1260} DEFINE MANUALS and TICK DEFINITIVE MANUALS
+        ' DEFINE MANUALS and TICK DEFINITIVE MANUALS
         CheckBox_Add_Pedal.Checked = manual(Pedal).is_Actived
         ' Assigning Checked raises CheckedChanged only when the value differs. Any handler on
         ' these boxes therefore runs during painting whenever the stored flag and the box
@@ -22,7 +22,7 @@ Partial Public Class FormMain
         CheckBox_Add_Positive.Checked = manual(Positive).is_Actived
         CheckBox_Add_Choir.Checked = manual(choir).is_Actived
 
-        ' {1270} MANUAL KEYS
+        ' MANUAL KEYS
         TextBoxKeyPedal.Text = manual(Pedal).numberOfKeys
         ' Option Strict Off lets numberOfKeys be assigned to Text without an explicit conversion.
         ' If it holds a number such as 61, the box shows "61".
@@ -41,11 +41,11 @@ Partial Public Class FormMain
     ''' </summary>
     Private Sub PanelRank_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PanelRank.Paint
 
-        ' {1280} TINT REGISTER CHECK BOXES IN ACTIVE COLOR, ACCORDING TO THE LOADED RANK
+        ' TINT REGISTER CHECK BOXES IN ACTIVE COLOR, ACCORDING TO THE LOADED RANK
 
         Dim flagBoxChecked As Boolean
 
-        ' {1290} CHECK BOXES ARE TINTED TOGHETER WITH THE LOADED RANK, ONLY IN PANEL RANK (NOT IN NOTE DRAWER)
+        ' CHECK BOXES ARE TINTED TOGHETER WITH THE LOADED RANK, ONLY IN PANEL RANK (NOT IN NOTE DRAWER)
 
         flagBoxChecked = stopRank(activeManual, 0).boxChecked
         ' Both branches assign a colour, so every box is recoloured on each call. None keeps the
@@ -694,15 +694,15 @@ Partial Public Class FormMain
     ''' </summary>
     Private Sub PanelSamples_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PanelSamples.Paint
 
-        ' {1300} READ AND SHOW RANK PARAMETERS
+        ' READ AND SHOW RANK PARAMETERS
 
-        ' {1310} SHOW ACTIVE MANUAL AND ACTIVE RANK
+        ' SHOW ACTIVE MANUAL AND ACTIVE RANK
         LabelActiveManual.Text = manual(activeManual).name
         ' This shows the rank's index, the same number used for Rank and stopRank below, not a
         ' rank name.
         LabelActiveRank.Text = activeRank.ToString
 
-        ' {1320} SHOW IF SEPARATE RELEASE SAMPLES ARE ACTIVATED FOR THE RANK
+        ' SHOW IF SEPARATE RELEASE SAMPLES ARE ACTIVATED FOR THE RANK
         If Rank(activeRank).withSeparateNormalRelease = "Y" Then
             ' Only a value equal to "Y" turns the option on. Any other value, including an empty
             ' or unset string, takes the Else branch and clears the display.
@@ -741,7 +741,7 @@ Partial Public Class FormMain
             TextBoxShortDuration.Text = ""
         End If
 
-        ' {1330} TICK THE PROPER RADIO BUTTON (FOR ONLY ONE TREMULANT) OF THE LOADED RANK
+        ' TICK THE PROPER RADIO BUTTON (FOR ONLY ONE TREMULANT) OF THE LOADED RANK
         Select Case stopRank(activeManual, activeRank).tremulantModel
             ' Only codes 0 to 5 have a button here. Any other tremulantModel matches no case, so
             ' nothing is ticked and the button left over from the previously shown rank stays

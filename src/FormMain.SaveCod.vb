@@ -4,23 +4,21 @@ Partial Public Class FormMain
     '*****************************************************************
     Private Sub enclose_active_stops()
 
-        Dim man As Integer = activeManual
-        Dim rank As Integer = activeRank
         ' Each menu applies only to its own manual: Swell to 2, Positive to 3, Choir to 4. Only
         ' the active rank of the active manual is changed.
         If AllSwellIsEnclosedMenu.Checked = True And activeManual = Swell Then
-            stopRank(man, rank).enclosure = swBoxID(activeManual)
+            stopRank(activeManual, activeRank).enclosure = swBoxID(activeManual)
             ' This only sets the box. Clearing a menu never removes an enclosure already stored.
             CheckBoxIsEnclosed.Checked = True
             CheckBoxIsEnclosed.Refresh()
         End If
         If AllPositiveIsEnclosedMenu.Checked = True And activeManual = Positive Then
-            stopRank(man, rank).enclosure = swBoxID(activeManual)
+            stopRank(activeManual, activeRank).enclosure = swBoxID(activeManual)
             CheckBoxIsEnclosed.Checked = True
             CheckBoxIsEnclosed.Refresh()
         End If
         If AllChoirIsEnclosedMenu.Checked = True And activeManual = choir Then
-            stopRank(man, rank).enclosure = swBoxID(activeManual)
+            stopRank(activeManual, activeRank).enclosure = swBoxID(activeManual)
             CheckBoxIsEnclosed.Checked = True
             CheckBoxIsEnclosed.Refresh()
         End If
@@ -118,7 +116,7 @@ Partial Public Class FormMain
 
     Sub write_ranks_settings()
         With RTBox
-            For i = 0 To CInt(nbrRankInTheSet) - 1
+            For i = 0 To nbrRankInTheSet - 1
                 ' A two-digit index, so rank 7 gives "[RANK_07]".
                 .Text += vbLf + "[RANK_" + Format(i, "00") + "]"
                 .Text += vbLf + "sampleSet=" + Rank(i).sampleSet

@@ -414,7 +414,7 @@ Partial Public Class FormMain
 
     Private Sub TrackBarTuningError_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TrackBarTuningError.Scroll
         ' Slider steps are fifths: a slider value of 7 gives 1.4.
-        maxTuningError = Val(TrackBarTuningError.Value) / 5
+        maxTuningError = TrackBarTuningError.Value / 5
         LabelTuningError.Text = maxTuningError.ToString
 
     End Sub

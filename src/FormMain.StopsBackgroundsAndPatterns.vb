@@ -6,27 +6,22 @@ Partial Public Class FormMain
     '--------------------------
     Private Sub PanelParamStop_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PanelParamStop.Paint
 
-        ' The locals mirror activeManual and activeRank. Some lines use the fields directly, and
-        ' both give the same slot.
-        Dim idxManual As Integer = activeManual
-        Dim idxRank As Integer = activeRank
-
         ' Rank is indexed by rank only, so name, percussive flag, sample set and release flags are
         ' shared by every manual. stopRank holds the per-manual settings.
         LabelEditedStop.Text = Rank(activeRank).rankName             ' Hauptwerk Stop Name
         LabelEditedStop.BackColor = manual(activeManual).color       ' Couleurs du clavier dans Hauptwerk
 
-        TextBoxDisplayedName.Text = stopRank(idxManual, idxRank).displayedName   ' Display Name
+        TextBoxDisplayedName.Text = stopRank(activeManual, activeRank).displayedName   ' Display Name
 
 
         ' Volumes bas et aigü 
         '-------------------
 
-        TrackBarVolume36.Value = stopRank(idxManual, idxRank).volume36
-        Labelvolume36.Text = "Bass Level " & stopRank(idxManual, idxRank).volume36
+        TrackBarVolume36.Value = stopRank(activeManual, activeRank).volume36
+        Labelvolume36.Text = "Bass Level " & stopRank(activeManual, activeRank).volume36
 
-        TrackBarVolume96.Value = stopRank(idxManual, idxRank).volume96
-        LabelVolume96.Text = "Treeble " & stopRank(idxManual, idxRank).volume96
+        TrackBarVolume96.Value = stopRank(activeManual, activeRank).volume96
+        LabelVolume96.Text = "Treeble " & stopRank(activeManual, activeRank).volume96
 
         ' Tremulant profondeur
         '---------------------
@@ -51,24 +46,24 @@ Partial Public Class FormMain
         ' hauteur des sons
         '-----------------
 
-        TextBoxPitch36.Text = stopRank(idxManual, idxRank).pitch36
-        TextBoxPitch96.Text = stopRank(idxManual, idxRank).pitch96
-        TextBoxSampleSet.Text = Rank(idxRank).sampleSet
+        TextBoxPitch36.Text = stopRank(activeManual, activeRank).pitch36
+        TextBoxPitch96.Text = stopRank(activeManual, activeRank).pitch96
+        TextBoxSampleSet.Text = Rank(activeRank).sampleSet
 
         ' Variable d'etat du sample set
         ' Sample set
-        If Rank(idxRank).withSeparateNormalRelease = "Y" Then
+        If Rank(activeRank).withSeparateNormalRelease = "Y" Then
             CheckBoxNormalRelease.Checked = True
         Else
             CheckBoxNormalRelease.Checked = False
         End If
 
-        If Rank(idxRank).withSeparateMediumRelease = "Y" Then
+        If Rank(activeRank).withSeparateMediumRelease = "Y" Then
             CheckBoxMediumRelease.Checked = True
         Else
             CheckBoxMediumRelease.Checked = False
         End If
-        If Rank(idxRank).withSeparateShortRelease = "Y" Then
+        If Rank(activeRank).withSeparateShortRelease = "Y" Then
             CheckBoxShortRelease.Checked = True
         Else
             CheckBoxShortRelease.Checked = False
@@ -79,7 +74,7 @@ Partial Public Class FormMain
         '--------------------------
 
 
-        Select Case stopRank(idxManual, idxRank).transpo
+        Select Case stopRank(activeManual, activeRank).transpo
 
             Case 0
                 RadioButtonTranspo0.Checked = True
@@ -99,9 +94,9 @@ Partial Public Class FormMain
 
         ' Stop enclosed?
         '---------------
-        If stopRank(idxManual, idxRank).enclosure > &H0 Then
+        If stopRank(activeManual, activeRank).enclosure > 0 Then
             CheckBoxIsEnclosed.Checked = True
-            LabelEnclosure.Text = stopRank(idxManual, idxRank).enclosure
+            LabelEnclosure.Text = stopRank(activeManual, activeRank).enclosure
             NumericSwellBox.Value = stopRank(activeManual, activeRank).swellBoxModel
             NumericSwellBox.Enabled = True
         Else
@@ -118,7 +113,7 @@ Partial Public Class FormMain
     '------------------
     Private Sub PanelCouplers_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PanelCouplers.Paint
 
-        ' Chody
+        ' Choir
         CheckBoxCoupler22.Enabled = CheckBox_Add_Choir.Checked
         CheckBoxCoupler23.Enabled = CheckBox_Add_Choir.Checked
         CheckBoxCoupler24.Enabled = CheckBox_Add_Choir.Checked
@@ -182,7 +177,7 @@ Partial Public Class FormMain
             sender.backcolor = Color.Orange ' If left button we illuminate the stop button
 
             ' If registred we change variables 
-            stopRank(CInt(activeManual), idxRank).boxChecked = True ' pour les elmts du panel parametres 
+            stopRank(activeManual, idxRank).boxChecked = True ' pour les elmts du panel parametres 
 
             ' Playback
             If soundOn Then
@@ -203,7 +198,7 @@ Partial Public Class FormMain
             sender.backcolor = Color.LightGreen
 
             ' If registred we change variables 
-            stopRank(CInt(activeManual), idxRank).boxChecked = False ' pour les elmts du panel parametres 
+            stopRank(activeManual, idxRank).boxChecked = False ' pour les elmts du panel parametres 
             activeRank = idxRank
         End If
 
@@ -576,7 +571,6 @@ Partial Public Class FormMain
         Dim iSection As Object
         Dim Section As Object
         Dim key As Object
-        Dim iKey As Object
         Dim defVal As Object
 
         ' If the file does not exist, requiredCount and the package arrays keep their previous

@@ -33,8 +33,6 @@ Partial Public Class FormMain
     ''' call it consumes two consecutive rankID values.
     ''' </summary>
     Private Sub write_stop(ByVal idxman, ByVal wstop, ByVal stopCounter)
-        Dim rank_name = Rank(wstop).rankName
-
         ' rankID - 1 is the ID just written by write_stop_rank, so the knob index equals that rank
         ' ID. Calling this without the rank entry first picks the wrong knob.
         stopKnobIdx = rankID - 1
