@@ -9,7 +9,7 @@ Partial Public Class FormMain
 
     Public Sub Save_the_ODF()
 
-        Dim messagg As String = ""
+        Dim message As String = ""
 
         filetype = RichTextBoxStreamType.PlainText
         ' For an organ name of " Test " and a uniqueID of 42, this gives "Test-(42)" followed by
@@ -46,9 +46,9 @@ Partial Public Class FormMain
             ' the original.
             My.Computer.FileSystem.RenameFile(ODF_path_and_name, ODF_Name & "_back")
             If French Then
-                messagg = "Votre ODF précedent : " & ODF_Name & " a été renommé : " & ODF_path_and_name & "_back" & vbCrLf
+                message = "Votre ODF précedent : " & ODF_Name & " a été renommé : " & ODF_path_and_name & "_back" & vbCrLf
             Else
-                messagg = "Previous ODF : " & ODF_Name & " has been renamed : " & ODF_path_and_name & "_back" & vbCrLf
+                message = "Previous ODF : " & ODF_Name & " has been renamed : " & ODF_path_and_name & "_back" & vbCrLf
             End If
         End If
 
@@ -79,19 +79,19 @@ Partial Public Class FormMain
             Exit Sub
         End Try
 
-        Dim length_len As Integer = Len(FormODF.RTB.Text)
-        Dim length_file As Integer = 0
+        Dim textLength As Integer = Len(FormODF.RTB.Text)
+        Dim fileLength As Integer = 0
 
 
-        ' length_file starts at 0, so any non-empty text is written again at least once. The size
+        ' fileLength starts at 0, so any non-empty text is written again at least once. The size
         ' shown in the final message comes from this loop. Empty text skips the loop and reports
         ' 0. The loop compares the character count of the text with the byte size of the file.
-        While length_file < length_len
+        While fileLength < textLength
 
 
             FormODF.RTB.SaveFile(ODF_path_and_name, filetype)
             Dim info As FileInfo = My.Computer.FileSystem.GetFileInfo(ODF_path_and_name)
-            length_file = info.Length
+            fileLength = info.Length
             ProgressBar.Maximum = Len(FormODF.RTB.Text)
             ' The bar moves one step per write attempt, not per character written.
             ProgressBar.Value += 1
@@ -103,9 +103,9 @@ Partial Public Class FormMain
 
         Button_Save_ODF.BackColor = Color.ForestGreen
         If French Then
-            MsgBox("Votre ODF a été sauvegardé comme : " + vbCrLf + ODF_path_and_name + vbCrLf + "Taille du fichier ODF = " + length_file.ToString + vbCrLf & FormODF.RTB.Lines.Count & " lignes de code XML.")
+            MsgBox("Votre ODF a été sauvegardé comme : " + vbCrLf + ODF_path_and_name + vbCrLf + "Taille du fichier ODF = " + fileLength.ToString + vbCrLf & FormODF.RTB.Lines.Count & " lignes de code XML.")
         Else
-            MsgBox("Your ODF has been saved as : " + vbCrLf + ODF_path_and_name + vbCrLf + "ODF length = " + length_file.ToString + vbCrLf & FormODF.RTB.Lines.Count & " lines of XML code.")
+            MsgBox("Your ODF has been saved as : " + vbCrLf + ODF_path_and_name + vbCrLf + "ODF length = " + fileLength.ToString + vbCrLf & FormODF.RTB.Lines.Count & " lines of XML code.")
 
 
         End If
